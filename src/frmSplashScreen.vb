@@ -1,0 +1,25 @@
+Public NotInheritable Class frmSplashScreen
+
+    ''' <summary>
+    ''' Version.Text is used as the format string, so it must still hold "Version {0}.{1:00}" when
+    ''' this runs; version 2.5 gives "Version 2.05".
+    ''' </summary>
+    Private Sub frmSplashScreen_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Set up the dialog text at runtime according to the application's assembly information.  
+
+        'Application title
+        If My.Application.Info.Title <> "" Then
+            ApplicationTitle.Text = My.Application.Info.Title
+        Else
+            'If the application title is missing, use the application name, without the extension
+            ApplicationTitle.Text = System.IO.Path.GetFileNameWithoutExtension(My.Application.Info.AssemblyName)
+        End If
+
+        'Format the version information using the text set into the Version control at design time as the
+        '  formatting string.  This allows for effective localization if desired.
+        Version.Text = System.String.Format(Version.Text, My.Application.Info.Version.Major, My.Application.Info.Version.Minor) + "   This product is licensed."
+
+        Copyright.Text = My.Application.Info.Copyright + " All rights reserved."
+    End Sub
+
+End Class

@@ -3,7 +3,7 @@ Imports System.Drawing.Printing
 Imports System.IO
 
 
-Module modGlobal
+Partial Module modGlobal
 
     ''' <summary>
     ''' Both thresholds have no As clause, so each Const takes Double from its literal.
@@ -95,25 +95,6 @@ Module modGlobal
         End Select
         Return result
     End Function
-
-    'Do a Help popup
-    'The following toolbar button help command is different than the menu item
-    '1Nov2010, As of VB/VS 2008 this was replaced with "Help.ShowHelp (MyForm, helpfile...)"
-    'Help.ShowHelp isn't a Function, but a Method
-    Public Sub ShowHelp(ByVal MasterForm As Form, ByVal LookFor As HelpNavigator, ByVal Topic As String)
-        ' The .chm is looked up in the executable's folder, not the current directory.
-        Dim helpFile As String = Application.StartupPath & "\TAcctHelp.chm"
-        Help.ShowHelp(MasterForm, helpFile, LookFor, Topic)
-    End Sub
-
-    'Do a Help popup to a specific topic
-    '1Nov2010, As of VB/VS 2008 this was replaced with "Help.ShowHelp (MyForm, helpFile...)"
-    'Help.ShowHelp isn't a Function, but a Method
-    Public Sub ShowHelpTopic(ByVal MasterForm As Form, ByVal URLFile As String)
-        ' URLFile is taken relative to the executable's folder, so topic pages must sit beside it.
-        Dim helpFile As String = Application.StartupPath & "\" & URLFile
-        Help.ShowHelp(MasterForm, helpFile)
-    End Sub
 
     'The follwoing function will remove all characters, except non-alpha (A-Z & a-z) chars from a string
     'The p parameter is set to indicate which characters to remove.

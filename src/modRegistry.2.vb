@@ -1,4 +1,4 @@
-Module modRegistry
+Partial Module modRegistry
 
 
    Public Sub SetLastFileOpened(ByVal FilePath As String)

@@ -1,6 +1,6 @@
 Imports Microsoft.Win32
 
-Module modRegistry
+Partial Module modRegistry
 
     '20Dec2010, Added to set and get the Web Update Options
     '11FEb2011, Added Open Last Notebook at startup
@@ -209,19 +209,6 @@ Module modRegistry
 
         Next
 
-    End Sub
-
-    ''' <summary>
-    ''' regKey must refer to an open, writable key before any call, or this throws
-    ''' NullReferenceException. A String argument is stored as REG_SZ.
-    ''' </summary>
-    Public Sub SetValue(ByVal Key As String, ByVal oldValue As String)
-        'Create a key value pair 
-        '(Key, Value)
-        RegistryValue = oldValue
-
-        'create a value name and insert/associate value data
-        regKey.SetValue(Key, oldValue)
     End Sub
 
     ''' <summary>

@@ -1,0 +1,2 @@
+Public Class frmProcessing
+End Class

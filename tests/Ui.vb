@@ -11,6 +11,7 @@ Friend Module Ui
     Private mInvoker As Control
     Private ReadOnly mAnswers As New Queue(Of Action(Of Form))
     Private mUnexpected As String
+    Private mAnswering As Boolean
 
     ''' <summary>The text of each message box answered during the last Run.</summary>
     Public ReadOnly Messages As New List(Of String)
@@ -18,7 +19,7 @@ Friend Module Ui
     Public Sub Run(ByVal work As Action, ByVal ParamArray answers() As Action(Of Form))
         If mInvoker Is Nothing Then Start()
         Dim failure As ExceptionDispatchInfo = Nothing
-        mInvoker.Invoke(Sub()
+        Dim done = mInvoker.BeginInvoke(New MethodInvoker(Sub()
                             Messages.Clear()
                             mUnexpected = Nothing
                             mAnswers.Clear()
@@ -30,7 +31,8 @@ Friend Module Ui
                             Catch ex As Exception
                                 failure = ExceptionDispatchInfo.Capture(ex)
                             End Try
-                        End Sub)
+                        End Sub))
+        If Not done.AsyncWaitHandle.WaitOne(60000) Then Throw New Xunit.Sdk.XunitException("Timed out. Messages: " & String.Join(" | ", Messages))
         If failure IsNot Nothing Then failure.Throw()
         If mUnexpected IsNot Nothing Then Throw New Xunit.Sdk.XunitException("Unexpected dialog: " & mUnexpected)
         If mAnswers.Count > 0 Then Throw New Xunit.Sdk.XunitException(mAnswers.Count & " answers were not used. Messages: " & String.Join(" | ", Messages))
@@ -84,7 +86,7 @@ Friend Module Ui
 
     Private Sub AnswerDialog(ByVal sender As Object, ByVal e As EventArgs)
         Dim dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.Modal)
-        If dialog Is Nothing Then Return
+        If dialog Is Nothing OrElse mAnswering Then Return
         Dim message = MessageText(dialog)
         If mAnswers.Count = 0 Then
             If mUnexpected Is Nothing Then mUnexpected = dialog.Text & ": " & message
@@ -92,12 +94,18 @@ Friend Module Ui
             Return
         End If
         If message IsNot Nothing Then Messages.Add(message)
-        Try
-            mAnswers.Dequeue()(dialog)
-        Catch ex As Exception
-            mUnexpected = ex.Message
-            dialog.Close()
-        End Try
+        Dim answer = mAnswers.Dequeue()
+        ' The answer runs after this tick, so that a dialog it opens is answered by a later tick.
+        mAnswering = True
+        mInvoker.BeginInvoke(New MethodInvoker(Sub()
+                                                   mAnswering = False
+                                                   Try
+                                                       answer(dialog)
+                                                   Catch ex As Exception
+                                                       mUnexpected = ex.Message
+                                                       dialog.Close()
+                                                   End Try
+                                               End Sub))
     End Sub
 
     Private Function MessageText(ByVal dialog As Form) As String

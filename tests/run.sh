@@ -2,7 +2,7 @@
 # Builds the program and its tests, then runs the tests under Mono on a virtual display.
 set -uo pipefail
 cd "$(dirname "$0")/.."
-dotnet build tests/TAcctAnalyzer.Tests.vbproj -c Release -nologo -v q -clp:ErrorsOnly || exit 1
+dotnet build tests/TAcctAnalyzer.Tests.vbproj -c Release -nologo -v q -clp:"ErrorsOnly;NoSummary" || exit 1
 runner="${NUGET_PACKAGES:-$HOME/.nuget/packages}/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
 log=$(mktemp)
 MONO_IOMAP=all xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/bin/Release/net48/TAcctAnalyzer.Tests.dll -parallel none -noshadow 2>&1 | tee "$log"

@@ -12,6 +12,9 @@ Friend Module Ui
     Private ReadOnly mAnswers As New Queue(Of Action(Of Form))
     Private mUnexpected As String
     Private mAnswering As Boolean
+    Private mAnswered As Form
+    Private mSeen As Form
+    Private mSeenTicks As Integer
 
     ''' <summary>The text of each message box answered during the last Run.</summary>
     Public ReadOnly Messages As New List(Of String)
@@ -32,9 +35,9 @@ Friend Module Ui
                                 failure = ExceptionDispatchInfo.Capture(ex)
                             End Try
                         End Sub))
-        If Not done.AsyncWaitHandle.WaitOne(60000) Then Throw New Xunit.Sdk.XunitException("Timed out. Messages: " & String.Join(" | ", Messages))
+        If Not done.AsyncWaitHandle.WaitOne(60000) Then Throw New Xunit.Sdk.XunitException("Timed out. Messages: " & String.Join(" | ", Messages) & " Forms: " & String.Join(" | ", Application.OpenForms.Cast(Of Form).Select(Function(f) f.Text & "/" & f.Visible & "/" & f.Modal & "/" & f.GetHashCode())))
         If failure IsNot Nothing Then failure.Throw()
-        If mUnexpected IsNot Nothing Then Throw New Xunit.Sdk.XunitException("Unexpected dialog: " & mUnexpected)
+        If mUnexpected IsNot Nothing Then Throw New Xunit.Sdk.XunitException("Unexpected dialog: " & mUnexpected & " Messages: " & String.Join(" | ", Messages))
         If mAnswers.Count > 0 Then Throw New Xunit.Sdk.XunitException(mAnswers.Count & " answers were not used. Messages: " & String.Join(" | ", Messages))
     End Sub
 
@@ -85,8 +88,12 @@ Friend Module Ui
     End Sub
 
     Private Sub AnswerDialog(ByVal sender As Object, ByVal e As EventArgs)
-        Dim dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.Modal)
+        Dim dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.Modal AndAlso f IsNot mAnswered)
         If dialog Is Nothing OrElse mAnswering Then Return
+        ' A dialog is answered once it has stood for a few ticks, after it has finished loading.
+        If dialog IsNot mSeen Then mSeen = dialog : mSeenTicks = 0
+        mSeenTicks += 1
+        If mSeenTicks < 4 Then Return
         Dim message = MessageText(dialog)
         If mAnswers.Count = 0 Then
             If mUnexpected Is Nothing Then mUnexpected = dialog.Text & ": " & message
@@ -99,6 +106,8 @@ Friend Module Ui
         mAnswering = True
         mInvoker.BeginInvoke(New MethodInvoker(Sub()
                                                    mAnswering = False
+                                                   mAnswered = dialog
+                                                   AddHandler dialog.VisibleChanged, Sub() If Not dialog.Visible AndAlso mAnswered Is dialog Then mAnswered = Nothing
                                                    Try
                                                        answer(dialog)
                                                    Catch ex As Exception

@@ -247,7 +247,6 @@ Partial Class frmPostedJournalEntries
         Me.BindingSource1.DataMember = "dtEntries_Posted"
         Me.BindingSource1.DataSource = Me.DataSet11
         Me.BindingSource1.Filter = ""
-        Me.BindingSource1.Sort = "EntryNumber, ID"
         '
         'MenuStrip1
         '
@@ -613,6 +612,7 @@ Partial Class frmPostedJournalEntries
         CType(Me.DataSet11, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DataGridView1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.BindingSource1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.BindingSource1.Sort = "EntryNumber, ID"
         Me.MenuStrip1.ResumeLayout(False)
         Me.MenuStrip1.PerformLayout()
         Me.ToolStrip1.ResumeLayout(False)

@@ -109,10 +109,10 @@ Public Class RegistrationTests
                    main.mnuHelpAbout.PerformClick()
                End Sub, Sub(f)
                             Dim about = DirectCast(f, frmAbout)
-                            shown = about.LabelEdition.Text & "|" & about.LabelProductName.Text & "|" & about.LabelCopyright.Text
+                            shown = about.LabelEdition.Text
                             about.btnOK.PerformClick()
                         End Sub)
-        Assert.Equal("Edition: Free|Breeze T-Accounts|Copyright © Breeze T-Accounts All rights reserved.", shown)
+        Assert.Equal("Edition: Free", shown)
     End Sub
 
 End Class

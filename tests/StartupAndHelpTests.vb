@@ -48,7 +48,7 @@ Public Class StartupAndHelpTests
         Dim licence As String = Nothing
         Ui.Run(Sub()
                    Dim main = OpenMain()
-                   LicenseFilePath = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "License\License.rtf")
+                   LicenseFilePath = IO.Path.Combine(IO.Path.GetDirectoryName(GetType(frmLicense).Assembly.Location), "License\License.rtf")
                    main.mnuHelpAbout.PerformClick()
                End Sub, Sub(f) DirectCast(f, frmAbout).btnLicense.PerformClick(),
                Sub(f)

@@ -88,8 +88,8 @@ Friend Module Ui
     End Sub
 
     Private Sub AnswerDialog(ByVal sender As Object, ByVal e As EventArgs)
-        Dim dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.Modal AndAlso f IsNot mAnswered)
-        If dialog Is Nothing OrElse mAnswering Then Return
+        Dim dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.Modal)
+        If dialog Is Nothing OrElse dialog Is mAnswered OrElse mAnswering Then Return
         ' A dialog is answered once it has stood for a few ticks, after it has finished loading.
         If dialog IsNot mSeen Then mSeen = dialog : mSeenTicks = 0
         mSeenTicks += 1

@@ -78,7 +78,7 @@ Partial Module modGlobal
       Dim TheDate As String = Now.ToLongDateString
       Try
          'always a year end date
-         Dim AsAtDate As String = "Decemeber 31, " & Now.Year.ToString
+         Dim AsAtDate As String = "December 31, " & Now.Year.ToString
 
          Select Case ReportName
             Case "General Journal", "General Ledger Summary", _

@@ -122,6 +122,7 @@ Public Class ReportTests
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".bxml")
         Dim options As DataSet1.dtReportOptionsDataTable = Nothing
         Dim report As String = Nothing
+        Dim cell As String = Nothing
         Ui.Run(Sub()
                    Dim main = OpenMain()
                    options = main.DataSet11.dtReportOptions
@@ -140,6 +141,7 @@ Public Class ReportTests
                    f.ButtonApply.PerformClick()
                    f.TextBoxValue.Text = "Acme Books"
                    f.ButtonApply.PerformClick()
+                   cell = options(1).HeaderLine & "|" & options(0).HeaderLine
                    f.RadioButtonCurrentColumn.Checked = True
                    f.DataGridView1.CurrentCell = f.DataGridView1(2, 0)
                    f.TextBoxValue.Text = "Acme Ltd"
@@ -154,12 +156,34 @@ Public Class ReportTests
                    DirectCast(Application.OpenForms.OfType(Of frmPostedJournalEntries).Single(), Form).Close()
                End Sub, Reply("OK"), Reply("OK"), Reply("No"), Reply("Yes"))
         Assert.Equal({"The Current Cell or Current Column cannot be edited!", "There is no Value to Apply to the Current Cell or Current Column!"}, Ui.Messages.Skip(1).Take(2))
+        Assert.Equal("Acme Books|My Company Name", cell)
         Assert.Contains("HeaderName: Acme Ltd", report)
         Assert.Contains("HeaderDate: As At  December 31, " & Now.Year, report)
         Assert.Contains("DataSetLedgerAccounts (50 rows)", report)
         Assert.Equal("My Company Name", options(0).HeaderLine)
         Assert.Equal("As At December 31, " & Now.Year, options(3).DateLine)
         IO.File.Delete(file)
+    End Sub
+
+    <Fact>
+    Public Sub RunningBalanceWithoutAnAccountFilterIsRefused()
+        Ui.Run(Sub()
+                   Dim main = OpenMain()
+                   PostSample(main)
+                   main.mnuBookkeepingPostedJournalEntries.PerformClick()
+               End Sub, Sub(posted)
+                            DirectCast(posted, frmPostedJournalEntries).mnuViewGeneralLedger.PerformClick()
+                            DirectCast(posted, frmPostedJournalEntries).mnuReportsOptions.PerformClick()
+                            posted.Close()
+                        End Sub,
+               Sub(form)
+                   Dim f = DirectCast(form, frmReportOptions)
+                   f.DataGridView1.CurrentCell = f.DataGridView1(1, 2)
+                   f.ButtonRun.PerformClick()
+                   f.Close()
+               End Sub, Reply("OK"))
+        Assert.Equal({"This report cannot be Run without a General Ledger Account Number Filter. Set a Filter first."}, Ui.Messages)
+        Assert.Empty(Application.OpenForms.OfType(Of frmReports))
     End Sub
 
 End Class

@@ -107,6 +107,7 @@ Friend Module Ui
         mInvoker.BeginInvoke(New MethodInvoker(Sub()
                                                    mAnswering = False
                                                    mAnswered = dialog
+                                                   mSeen = Nothing
                                                    AddHandler dialog.VisibleChanged, Sub() If Not dialog.Visible AndAlso mAnswered Is dialog Then mAnswered = Nothing
                                                    Try
                                                        answer(dialog)

@@ -62,7 +62,7 @@ Public Class frmJournalEntries
 
     Private Sub DataGridView2_CellValueChanged(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView2.CellValueChanged
         If frmMain.mnuToolsAutoCalculate.Checked = True Then
-            CalculateJournalEntry()
+            frmMain.CalculateAfterEdit(Sub() CalculateJournalEntry(), {DataGridView2})
         End If
     End Sub
 

@@ -85,6 +85,8 @@ Partial Public Class frmMain
                 grid_column = dgView.Columns(CreditColumnIndex)
                 grid_column.HeaderText = "Credit"
             End If
+            ' Mono does not repaint the column headers when their text changes.
+            dgView.Invalidate()
         Catch ex As Exception
             MsgBox("Set Data Grid Analytical State Error for " & dgView.Name & " Caused By: " & ex.Message, vbCritical + vbOKOnly, "Breeze T-Accounts")
         End Try

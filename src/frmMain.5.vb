@@ -1,5 +1,21 @@
 Partial Public Class frmMain
 
+    ''' <summary>
+    ''' Runs the calculation once the grid has finished the edit that raised CellValueChanged. Under
+    ''' Mono, Calculate's AcceptChanges resets the grids' rows, which ends a running edit again and
+    ''' raises CellValueChanged once more; the reset also moves each grid's current cell, so the cell
+    ''' the user went to is made current again.
+    ''' </summary>
+    Public Sub CalculateAfterEdit(ByVal calculation As MethodInvoker, ByVal grids As IEnumerable)
+        BeginInvoke(New MethodInvoker(Sub()
+                                          Dim cells = grids.Cast(Of DataGridView).ToDictionary(Function(g) g, Function(g) g.CurrentCellAddress)
+                                          calculation()
+                                          For Each cell In cells
+                                              If cell.Value.Y >= 0 AndAlso cell.Value.Y < cell.Key.RowCount Then cell.Key.CurrentCell = cell.Key(cell.Value.X, cell.Value.Y)
+                                          Next
+                                      End Sub))
+    End Sub
+
     Public Sub Calculate()
         Try
             ToolStripStatusLabel1.Text = "Calculating ..."
@@ -317,7 +333,7 @@ Partial Public Class frmMain
             ' totals stale.
             If ReadyToCalculate Then
                 If mnuToolsAutoCalculate.Checked Then
-                    Calculate()
+                    CalculateAfterEdit(AddressOf Calculate, cDataGrids)
                 End If
             End If
 

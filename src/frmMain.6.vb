@@ -11,7 +11,7 @@ Partial Public Class frmMain
         Try
             If ReadyToCalculate = True Then
                 If mnuToolsAutoCalculate.Checked = True Then
-                    Calculate()
+                    CalculateAfterEdit(AddressOf Calculate, cDataGrids)
                 End If
             End If
         Catch ex As Exception
@@ -22,7 +22,7 @@ Partial Public Class frmMain
         Try
             If ReadyToCalculate = True Then
                 If mnuToolsAutoCalculate.Checked = True Then
-                    Calculate()
+                    CalculateAfterEdit(AddressOf Calculate, cDataGrids)
                 End If
             End If
         Catch ex As Exception
@@ -33,7 +33,7 @@ Partial Public Class frmMain
         Try
             If ReadyToCalculate = True Then
                 If mnuToolsAutoCalculate.Checked = True Then
-                    Calculate()
+                    CalculateAfterEdit(AddressOf Calculate, cDataGrids)
                 End If
             End If
         Catch ex As Exception
@@ -44,7 +44,7 @@ Partial Public Class frmMain
         Try
             If ReadyToCalculate = True Then
                 If mnuToolsAutoCalculate.Checked = True Then
-                    Calculate()
+                    CalculateAfterEdit(AddressOf Calculate, cDataGrids)
                 End If
             End If
         Catch ex As Exception
@@ -55,7 +55,7 @@ Partial Public Class frmMain
         Try
             If ReadyToCalculate = True Then
                 If mnuToolsAutoCalculate.Checked = True Then
-                    Calculate()
+                    CalculateAfterEdit(AddressOf Calculate, cDataGrids)
                 End If
             End If
         Catch ex As Exception
@@ -66,7 +66,7 @@ Partial Public Class frmMain
         Try
             If ReadyToCalculate = True Then
                 If mnuToolsAutoCalculate.Checked = True Then
-                    Calculate()
+                    CalculateAfterEdit(AddressOf Calculate, cDataGrids)
                 End If
             End If
         Catch ex As Exception
@@ -77,7 +77,7 @@ Partial Public Class frmMain
         Try
             If ReadyToCalculate = True Then
                 If mnuToolsAutoCalculate.Checked = True Then
-                    Calculate()
+                    CalculateAfterEdit(AddressOf Calculate, cDataGrids)
                 End If
             End If
         Catch ex As Exception
@@ -88,7 +88,7 @@ Partial Public Class frmMain
         Try
             If ReadyToCalculate = True Then
                 If mnuToolsAutoCalculate.Checked = True Then
-                    Calculate()
+                    CalculateAfterEdit(AddressOf Calculate, cDataGrids)
                 End If
             End If
         Catch ex As Exception

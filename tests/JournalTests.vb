@@ -9,7 +9,7 @@ Public Class JournalTests
 
     Private Shared Sub Amount(ByVal grid As DataGridView, ByVal account As Integer, ByVal column As String, ByVal value As Double)
         Dim row = grid.Rows.Cast(Of DataGridViewRow).First(Function(r) CInt(r.Cells("AccountNumberDataGridViewTextBoxColumn").Value) = account)
-        row.Cells(column).Value = value
+        TAccountTests.Type(grid, row.Index, row.Cells(column).ColumnIndex, value)
     End Sub
 
     Private Shared Sub Header(ByVal form As frmJournalEntries, ByVal index As Integer, ByVal day As Date, ByVal explanation As String)
@@ -102,11 +102,12 @@ Public Class JournalTests
     Public Sub OpeningBalancesArePostedAsEntryZeroAndReplaced()
         Dim file = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName() & ".bxml")
         Dim main As frmMain = Nothing
-        Dim opening As String = Nothing
+        Dim opening, totals As String
         Dim postOpening = Function(debit As Double) Journal(Sub(f)
                                                           f.ButtonShowDetails.PerformClick()
                                                           Amount(f.DataGridView2, 1, "DebitDataGridViewTextBoxColumn", debit)
                                                           Amount(f.DataGridView2, 21, "CreditDataGridViewTextBoxColumn", debit)
+                                                          totals = f.ToolStripStatusLabelTlCR.Text & "|" & f.ToolStripStatusLabelNetDRCR.Text & "|" & main.TxtAcct1_FootDr.Text & "|" & main.TxtAcct5_FootCR.Text
                                                           f.mnuPostToGeneralLedger.PerformClick()
                                                       End Sub)
         Ui.Run(Sub()
@@ -134,6 +135,7 @@ Public Class JournalTests
         Assert.Equal(2, main.DataSet11.dtEntries_Posted.Count)
         Assert.Equal(1500.0, main.DataSet11.dtEntries_Posted.Compute("Sum(Debit)", "EntryNumber = 0"))
         Assert.Equal("1,500.00|1,500.00|1,500.00", opening)
+        Assert.Equal("1,500.00|0.00|1,500.00|1,500.00", totals)
         Assert.Equal(300, main.DataSet11.dtEntries.Count)
         IO.File.Delete(file)
     End Sub

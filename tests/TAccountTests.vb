@@ -1,8 +1,13 @@
 ''' <summary>The T-account jobs of the main window, through frmMain as the program makes it.</summary>
 Public Class TAccountTests
 
-    Private Shared Sub Type(ByVal grid As DataGridView, ByVal row As Integer, ByVal column As Integer, ByVal amount As Double)
-        grid.Rows(row).Cells(column).Value = amount
+    ''' <summary>Types into a cell as a user does, through the grid's edit, and lets the queued calculation run.</summary>
+    Public Shared Sub Type(ByVal grid As DataGridView, ByVal row As Integer, ByVal column As Integer, ByVal text As String)
+        grid.CurrentCell = grid.Rows(row).Cells(column)
+        grid.BeginEdit(True)
+        grid.EditingControl.Text = text
+        grid.EndEdit()
+        Application.DoEvents()
     End Sub
 
     <Fact>
@@ -11,6 +16,7 @@ Public Class TAccountTests
                    Dim main = OpenMain()
                    Type(main.DataGridViewAcct1, 0, main.DataGridDebitColIndex, 500)
                    Assert.Equal("500.00", main.TxtAcct1_FootDr.Text)
+                   Assert.Equal(main.DataGridDebitColIndex, main.DataGridViewAcct1.CurrentCell.ColumnIndex)
                    Assert.Equal("500.00", main.TxtAcct1_BalanceDr.Text)
                    Assert.Equal("500.00", main.TxtAcctEquationNet.Text)
                    Assert.Equal(Color.Black, main.TxtAcctEquationNet.ForeColor)
@@ -35,7 +41,11 @@ Public Class TAccountTests
                    Type(main.DataGridViewAcct3, 1, main.DataGridCreditColIndex, 200)
                    Assert.Equal("-200.00", main.TxtAcctEquationNet.Text)
                    Assert.Equal(Color.Red, main.TxtAcctEquationNet.ForeColor)
-               End Sub)
+
+                   Type(main.DataGridViewAcct3, 1, main.DataGridCreditColIndex, "abc")
+                   Assert.Equal(200.0, main.DataGridViewAcct3.Rows(1).Cells(main.DataGridCreditColIndex).Value)
+                   Assert.Equal("Account 3 Data Grid Edit Error. The current edit will be cancelled!", Ui.Messages.Single())
+               End Sub, Reply("OK"))
     End Sub
 
     <Fact>

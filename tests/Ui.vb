@@ -13,6 +13,8 @@ Friend Module Ui
     Private mUnexpected As String
     Private mAnswering As Boolean
     Private mAnswered As Form
+    ' The dialogs whose answer is still running: one busy after its message box is answered is not answered again.
+    Private ReadOnly mBusy As New HashSet(Of Form)
     Private mSeen As Form
     Private mSeenTicks As Integer
 
@@ -89,7 +91,7 @@ Friend Module Ui
 
     Private Sub AnswerDialog(ByVal sender As Object, ByVal e As EventArgs)
         Dim dialog = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.Modal)
-        If dialog Is Nothing OrElse dialog Is mAnswered OrElse mAnswering Then Return
+        If dialog Is Nothing OrElse dialog Is mAnswered OrElse mBusy.Contains(dialog) OrElse mAnswering Then Return
         ' A dialog is answered once it has stood for a few ticks, after it has finished loading.
         If dialog IsNot mSeen Then mSeen = dialog : mSeenTicks = 0
         mSeenTicks += 1
@@ -109,11 +111,14 @@ Friend Module Ui
                                                    mAnswered = dialog
                                                    mSeen = Nothing
                                                    AddHandler dialog.VisibleChanged, Sub() If Not dialog.Visible AndAlso mAnswered Is dialog Then mAnswered = Nothing
+                                                   mBusy.Add(dialog)
                                                    Try
                                                        answer(dialog)
                                                    Catch ex As Exception
                                                        mUnexpected = ex.Message
                                                        dialog.Close()
+                                                   Finally
+                                                       mBusy.Remove(dialog)
                                                    End Try
                                                End Sub))
     End Sub

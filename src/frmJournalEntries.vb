@@ -633,8 +633,9 @@ AddHeader:
                 End If
             Next x
             ' For example, entry 5 with accounts 101 and 200 gives (EntryNumber = 5) and
-            ' (AccountNumber = 101 or AccountNumber = 200).
-            sTFilterString = "(" & sTFilterString & ") and (" & sJFilterString & ")"
+            ' (AccountNumber = 101 or AccountNumber = 200). With no active T-accounts the entry
+            ' alone filters.
+            sTFilterString = "(" & sTFilterString & ")" & If(Len(sJFilterString) > 0, " and (" & sJFilterString & ")", "")
             Dim parms As ReportSettings
             parms.ReportHeaderLine = "Breeze T-Accounts"
             parms.ReportDateLine = FormatDateTime(Now, DateFormat.LongDate)

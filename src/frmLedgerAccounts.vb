@@ -115,12 +115,6 @@ Public Class frmLedgerAccounts
             'build string for MSG prompt with list of ledger accounts to be part of schema
 
             For iRec = 0 To (Me.BindingSource1.Count - 1)
-                'check collection count to makesure that there are less than the max that can be displayed in T-Analyzer.
-                'All ledger accounts with the T-Account field must be the schema can be loaded into the collection.
-                If LedgerAccountCollection.Count > 9 Then
-                    MsgBox("Note: The T-Account Schema can only include 9 Ledger Account numbers. [" & LedgerAccountCollection.Count & "] are currently selected!", vbCritical, "Breeze T-Accounts")
-                    Exit Sub
-                End If
                 ' Rows are read in BindingSource order, so the saved file lists accounts in grid
                 ' order.
                 DRV = Me.BindingSource1.Item(iRec)
@@ -128,6 +122,12 @@ Public Class frmLedgerAccounts
                     LedgerAccountCollection.Add(DRV("Number"))
                 End If
             Next
+            'check collection count to makesure that there are less than the max that can be displayed in T-Analyzer.
+            'All ledger accounts with the T-Account field must be the schema can be loaded into the collection.
+            If LedgerAccountCollection.Count > 9 Then
+                MsgBox("Note: The T-Account Schema can only include 9 Ledger Account numbers. [" & LedgerAccountCollection.Count & "] are currently selected!", vbCritical, "Breeze T-Accounts")
+                Exit Sub
+            End If
 
             If LedgerAccountCollection.Count > 0 Then
                 ' A VB Collection is 1-based, so the loop runs from 1 to Count.
@@ -253,6 +253,7 @@ Public Class frmLedgerAccounts
                 If NewJournalEntryForm.PostLedgerAccountOpenBalanceRefresh = True Then
                     frmMain.LoadNewJournalEntriesOnly()
                 End If
+                NewJournalEntryForm.Dispose()
             Else
                 MsgBox("Ledger Account Opening Balancess can only be posted to the General Ledger in a open file. There is no file open!", vbCritical, "Breeze T-Accounts")
             End If

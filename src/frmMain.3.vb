@@ -312,7 +312,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub DefaultActiveTAccounts()
         Try
-            ActiveTAccts.Clear()
+            ClearActiveTAccounts()
             For i = 1 To MaxTAccounts
                 ' Every position matches exactly one case, so after each pass the collection holds
                 ' i items and Item(i) below is the number just added.
@@ -331,8 +331,7 @@ Partial Public Class frmMain
                 End Select
                 If Debugging Then MsgBox("DefaultActiveTAccounts: Added: " & ActiveTAccts.Item(i), MsgBoxStyle.OkOnly, "Debug")
             Next
-            ' This only sets flags to True. Rows that were flagged active before this call and are
-            ' absent from the default list stay flagged.
+            ' The old flags were cleared above, so only the default list is flagged.
             SelectActiveTAccount()
             SetEntriesDataViewFilters()
         Catch ex As Exception

@@ -149,6 +149,7 @@ Partial Public Class frmMain
 
             frmLedgerActForm.BindingSource1.DataSource = DataSet11.dtLedgerAccounts
             frmLedgerActForm.ShowDialog()
+            frmLedgerActForm.Dispose()
             ' Headings are reapplied after the dialog closes, so they follow the current type text
             ' boxes.
             SetAnalyticalState()

@@ -199,9 +199,10 @@ Partial Public Class frmMain
             '*** ACCOUNT TYPE SUMMARY ***
             '   Calculate the Net Dr/(CR)
             Dim netDRCR As Double
-            ' With no rows to sum, Compute returns DBNull. The conversion to Double then throws,
-            ' control jumps to the Catch, and the boxes after this point keep their old text.
-            netDRCR = DataSet11.dtAccountTypes.Compute("Sum(Value)", "")
+            ' With no rows to sum, as in an empty ledger, Compute returns DBNull, which counts as
+            ' 0 here and in the sums below.
+            Dim sum As Object = DataSet11.dtAccountTypes.Compute("Sum(Value)", "")
+            netDRCR = If(IsDBNull(sum), 0, sum)
             TxtAccountTypeSummaryNetDRCR.Text = FormatNumber(netDRCR, 2)
             ' Zero is green, a debit excess is black and a credit excess is red.
             If netDRCR = 0 Then
@@ -222,25 +223,30 @@ Partial Public Class frmMain
             Dim assets As Double
             ' The index order is 1 assets, 2 liabilities, 3 equity, 4 revenue, 5 expenses. Each
             ' name is put inside single quotes in the filter, so a name must not contain a quote.
-            assets = DataSet11.dtAccountTypes.Compute("Sum(Value)", "Type = '" & cAccountTypes(1) & "'")
+            sum = DataSet11.dtAccountTypes.Compute("Sum(Value)", "Type = '" & cAccountTypes(1) & "'")
+            assets = If(IsDBNull(sum), 0, sum)
             TxtAcctEquationAssets.Text = FormatNumber(assets, 2)
 
             ' *** TOTAL Liabilities = Cr(Dr) ***
             Dim liabs As Double
             '       Calculate Liabilities Cr as zero base (reversing credit into a positive value)
-            liabs = DataSet11.dtAccountTypes.Compute("Sum(Value)", "Type = '" & cAccountTypes(2) & "'") * -1
+            sum = DataSet11.dtAccountTypes.Compute("Sum(Value)", "Type = '" & cAccountTypes(2) & "'")
+            liabs = If(IsDBNull(sum), 0, sum) * -1
             TxtAcctEquationLiabilities.Text = FormatNumber(liabs, 2)
 
             ' *** TOTAL Equity = Cr(Dr) ***
             Dim equity As Double
             '       Calculate Equity Cr as zero base (reversing credit into a positive value)
-            equity = DataSet11.dtAccountTypes.Compute("Sum(Value)", "Type = '" & cAccountTypes(3) & "'")
+            sum = DataSet11.dtAccountTypes.Compute("Sum(Value)", "Type = '" & cAccountTypes(3) & "'")
+            equity = If(IsDBNull(sum), 0, sum)
             ' Revenue is summed with its stored sign; the sign flip comes in the combined equity
             ' figure below.
             Dim revenue As Double
-            revenue = DataSet11.dtAccountTypes.Compute("Sum(Value)", "Type = '" & cAccountTypes(4) & "'") 'Revenue (Cr Dr)
+            sum = DataSet11.dtAccountTypes.Compute("Sum(Value)", "Type = '" & cAccountTypes(4) & "'") 'Revenue (Cr Dr)
+            revenue = If(IsDBNull(sum), 0, sum)
             Dim expenses As Double
-            expenses = DataSet11.dtAccountTypes.Compute("Sum(Value)", "Type = '" & cAccountTypes(5) & "'") 'Expense (Dr Cr)
+            sum = DataSet11.dtAccountTypes.Compute("Sum(Value)", "Type = '" & cAccountTypes(5) & "'") 'Expense (Dr Cr)
+            expenses = If(IsDBNull(sum), 0, sum)
             Dim equity1 As Double
             ' Expenses are debits, so they reduce equity. Example: equity -1000, revenue -300,
             ' expenses 200 sum to -1100, shown as 1100.
@@ -275,7 +281,8 @@ Partial Public Class frmMain
             '   Calculate the Net Dr/(CR)
             Dim netDRCRJERecords As Double
             ' This is the same empty-table rule as the account type sum.
-            netDRCRJERecords = DataSet11.dtJournalHeader.Compute("Sum(Value)", "")
+            sum = DataSet11.dtJournalHeader.Compute("Sum(Value)", "")
+            netDRCRJERecords = If(IsDBNull(sum), 0, sum)
             TxtJournalEntrySummaryNetDRCR.Text = FormatNumber(netDRCRJERecords, 2)
 
             ' *** JOURNAL ENTRY RECORDS TOTAL DEBITS, TOTAL CREDITS, AND NETDRCR IN FOOTER ***
@@ -283,8 +290,10 @@ Partial Public Class frmMain
             Dim Debits As Double
             Dim Credits As Double
             ' These totals cover every entry row, not only the nine displayed accounts.
-            Debits = DataSet11.dtEntries.Compute("Sum(Debit)", NoFilter)
-            Credits = DataSet11.dtEntries.Compute("Sum(Credit)", NoFilter)
+            sum = DataSet11.dtEntries.Compute("Sum(Debit)", NoFilter)
+            Debits = If(IsDBNull(sum), 0, sum)
+            sum = DataSet11.dtEntries.Compute("Sum(Credit)", NoFilter)
+            Credits = If(IsDBNull(sum), 0, sum)
             TextBoxTotalDebits.Text = FormatNumber(Debits, 2)
             TextBoxTotalCredits.Text = FormatNumber(Credits, 2)
             TextBoxDifferenceTLDRCR.Text = FormatNumber(Debits - Credits, 2)

@@ -405,6 +405,7 @@ Partial Public Class frmMain
                 ' posted journal entries.
                 DataSet11.WriteXml(OpenFilePath, XmlWriteMode.WriteSchema)
                 FileIsOpen = True
+                SaveFile = True
             End If
         Catch ex As Exception
             MsgBox("Save File Error Caused By: " & ex.Message, MsgBoxStyle.Critical, "Breeze T-Accounts")
@@ -426,12 +427,12 @@ Partial Public Class frmMain
                     ' The dataset is cleared before reading so rows from the file replace the
                     ' current rows instead of merging with them.
                     DataSet11.Clear()
-                    ' The path is taken before ReadXml, so later Saves go back to the file that
-                    ' was opened.
-                    OpenFilePath = OpenFileDialog1.FileName
                     ' ReadSchema reads the inline schema that SaveFile writes with WriteSchema, so
                     ' the two modes must stay paired.
-                    DataSet11.ReadXml(OpenFilePath, XmlReadMode.ReadSchema)
+                    DataSet11.ReadXml(OpenFileDialog1.FileName, XmlReadMode.ReadSchema)
+                    ' The path is taken only once ReadXml has succeeded, so later Saves go back to
+                    ' the file that was opened, and never over a file that could not be read.
+                    OpenFilePath = OpenFileDialog1.FileName
                     FileIsOpen = True
                     ' The displayed accounts are rebuilt from the loaded data before any
                     ' calculation.
@@ -460,8 +461,9 @@ Partial Public Class frmMain
                           "resetting go directly to the Save procedure! Proceed with New File procedure?", MsgBoxStyle.YesNo Or MsgBoxStyle.Information, _
                           "Breeze T-Accounts") = MsgBoxResult.Yes Then
                     ClearAllAndReset(False, True, False, False)
-                    ' SaveFile(False) shows the dialog only when OpenFilePath is empty. The clear
-                    ' above does not reset OpenFilePath.
+                    ' SaveFile(False) shows the dialog only when OpenFilePath is empty, so the path
+                    ' is reset for it to ask for the new file's location.
+                    OpenFilePath = ""
                     SaveFile(False)
                 End If
             End If
@@ -477,7 +479,8 @@ Partial Public Class frmMain
                 ' Saving is offered before the clear because ClearAllAndReset is called without
                 ' its prompt and posted-entry guard.
                 If MsgBox("Closing the open file will clear and reset data. Do you wish to save the current data first?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "Breeze T-Accounts") = MsgBoxResult.Yes Then
-                    SaveFile(False)
+                    ' A save that fails or is skipped leaves the file open with its data.
+                    If SaveFile(False) = False Then Exit Function
                 End If
             End If
             ' The clear runs even when no file is open. The path is reset only afterwards, so the
@@ -543,8 +546,8 @@ Partial Public Class frmMain
             If mnuViewFilterCondensed.Checked = True Then
                 ' The condensed view keeps only rows that carry an amount. Example:
                 ' "(AccountNumber = 1010 or AccountNumber = 2010) and (Debit <> 0 OR Credit <> 0
-                ' )".
-                ReportFilter = "(" & ReportFilter & ") and (Debit <> 0 OR Credit <> 0 )"
+                ' )". With no active T-accounts only the amount clause is left.
+                ReportFilter = If(Len(ReportFilter) > 0, "(" & ReportFilter & ") and ", "") & "(Debit <> 0 OR Credit <> 0 )"
             End If
             'END ReportFilter
 
@@ -587,19 +590,20 @@ Partial Public Class frmMain
                 Exit Sub
             End If
 
-            Dim frmBK As New frmPostedJournalEntries
             ' Posted entries are edited only inside an open file, so they always have a file to be
             ' saved to.
             If FileIsOpen = False Then
                 MsgBox("Bookkeeping with Posted General Journal Entries can only be done in a open file. There is no file open!", MsgBoxStyle.Critical, "Breeze T-Accounts")
                 Exit Sub
             End If
+            Dim frmBK As New frmPostedJournalEntries
             ' The dialog binds straight to the posted table in DataSet11, so its edits land in the
             ' same dataset that SaveFile writes.
             frmBK.BindingSource1.DataSource = DataSet11.dtEntries_Posted
             ' ShowDialog is modal, so the main form cannot change DataSet11 while posted entries
             ' are being edited.
             frmBK.ShowDialog()
+            frmBK.Dispose()
         Catch ex As Exception
             MsgBox("Open Bookeeping - Posted Gnereal Journal Entries Error Caused By: " & ex.Message, MsgBoxStyle.Critical, "Breeze T-Accounts")
         End Try

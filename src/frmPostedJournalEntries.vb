@@ -360,11 +360,11 @@ Public Class frmPostedJournalEntries
                             ' The journal view's filter is already "EntryNumber > 0" from
                             ' SetViewFilter, so the number is ANDed onto it. The ledger and
                             ' all-entries views replace the filter outright.
-                            mFilterString = mFilterString & " And " & "EntryNumber = " & No
+                            mFilterString = mFilterString & " And " & "EntryNumber = " & mActiveFilterNumber
                         Case ViewTypes.GeneralLedger
-                            mFilterString = "AccountNumber = " & No
+                            mFilterString = "AccountNumber = " & mActiveFilterNumber
                         Case Else
-                            mFilterString = "EntryNumber = " & No
+                            mFilterString = "EntryNumber = " & mActiveFilterNumber
                     End Select
 
                     ToolStripStatusLabelFilter.Text = "Filter: " & mFilterString
@@ -463,6 +463,7 @@ Public Class frmPostedJournalEntries
             f.FilterbyAccountNumber = mActiveFilterNumber
             f.View = mViewType
             f.ShowDialog()
+            f.Dispose()
         Catch excp As Exception
             MsgBox("Open Reports Options Error Caused By: " & excp.Message, MsgBoxStyle.Critical, "Breeze T-Accounts")
         Finally

@@ -47,7 +47,7 @@ Public Class frmReportOptions
     End Property
     ''' <summary>
     ''' This is a DataView RowFilter expression supplied by the caller. The running balance report
-    ''' appends a date clause to it.
+    ''' runs with a date clause added to it.
     ''' </summary>
     Public Property Filter() As String
         Get
@@ -373,6 +373,7 @@ Public Class frmReportOptions
                 grStyle.DateRangeEnd = dLast
             End If
             grStyle.ShowDialog()
+            grStyle.Dispose()
 
             ' DateRangeSet is False when the dialog was left without confirming a range, and the
             ' report is abandoned. Finally still closes the processing form.
@@ -387,10 +388,11 @@ Public Class frmReportOptions
             dataView.Table = frmMain.DataSet11.dtEntries_Posted
 
             'add the filter to access the General Ledger account
-            'and restricting the entries by the selected date range
-            mFilter &= " And (SortDate >= #" & DateRangeStart & "# " & _
-                        "And SortDate <= #" & DateRangeEnd & "#)"
-            dataView.RowFilter = mFilter
+            'and restricting the entries by the selected date range; the dates are written in the
+            'invariant form that the filter reads, and the caller's filter is kept for a next run
+            rFilterString = mFilter & " And (SortDate >= #" & DateRangeStart.ToString(Globalization.CultureInfo.InvariantCulture) & "# " & _
+                        "And SortDate <= #" & DateRangeEnd.ToString(Globalization.CultureInfo.InvariantCulture) & "#)"
+            dataView.RowFilter = rFilterString
 
             rSortString = "AccountNumber, SortDate, EntryNumber"
             ' Sorting by SortDate inside the account makes the balance accumulate in date order,
@@ -409,7 +411,7 @@ Public Class frmReportOptions
                 If dFirst < DateRangeStart Then
                     Dim rFilterObject As Object
                     Dim rFilter As String
-                    rFilter = "AccountNumber = " & mFilterbyAccountNumber & " And SortDate < #" & DateRangeStart & "#"
+                    rFilter = "AccountNumber = " & mFilterbyAccountNumber & " And SortDate < #" & DateRangeStart.ToString(Globalization.CultureInfo.InvariantCulture) & "#"
                     rFilterObject = frmMain.DataSet11.dtEntries_Posted.Compute("Sum(Value)", rFilter)
                     ' Sum over no matching rows yields DBNull, which fails IsNumeric and leaves
                     ' openBalance at 0.
@@ -461,7 +463,7 @@ Public Class frmReportOptions
             frmProcessing.Close()
             Application.DoEvents()
 
-            rFilterString = mFilter
+            rFilterString = dataView.RowFilter
 
             'report parameters:
             Dim uniqueParameters As Collection
@@ -514,6 +516,7 @@ Public Class frmReportOptions
             ' This runs on every exit path after the processing form was shown, including the
             ' cancelled date dialog and the unknown account.
             frmProcessing.Close()
+            Me.Cursor = Cursors.Default
         End Try
     End Sub
     Public Sub RunTrialBalance()

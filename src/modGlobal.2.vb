@@ -250,9 +250,9 @@ Partial Module modGlobal
       Try
          If File.Exists(HelpFilePath) Then
             If Len(TheTopic) > 0 Then
-               Help.ShowHelp(TheForm, HelpFilePath, HelpNavigator.TableOfContents, TheTopic)
+               Help.ShowHelp(TheForm, HelpFilePath, Navigate, TheTopic)
             Else
-               Help.ShowHelp(TheForm, HelpFilePath, HelpNavigator.TableOfContents)
+               Help.ShowHelp(TheForm, HelpFilePath, Navigate)
             End If
          Else
             MsgBox("No Help Available. Cannot Find Help File!", MsgBoxStyle.Critical, ApplicationTitle)

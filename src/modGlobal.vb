@@ -103,24 +103,24 @@ Partial Module modGlobal
     '   .NonAlphaNumeric remove only non-letter and number characters
     '   .NonAlphaNumericNonFS remove only non-letter, number and non-FileSeparator characters
     Public Function RemoveNonAlphabeticChars(ByVal s As String, ByVal p As CharsToRemove) As String
-        ' Apart from EndWords, this returns a regular-expression pattern for the chosen mode and
-        ' leaves s unchanged.
+        ' Apart from EndWords, this removes from s the characters that the chosen mode's
+        ' regular-expression pattern matches.
         Dim result As String
 
         Select Case p
             Case Is = CharsToRemove.EndWords
 
                 'Remove the punctuation
-                s = s.TrimEnd(CType(" .;\", Char))
+                s = s.TrimEnd(" .;\".ToCharArray())
 
                 'Next reduce to the last space, word
                 s = s.Remove(s.LastIndexOf(" "))  'Remove the last word
                 result = s
-                Exit Function
+                Return result
             Case Else
                 Dim removeList As String = ""
                 Select Case p
-                    ' Chars yields an empty pattern.
+                    ' Chars yields an empty pattern, which removes nothing.
                     Case Is = CharsToRemove.Chars
                         removeList = ""
                     Case Is = CharsToRemove.NonAlphabetic
@@ -142,7 +142,7 @@ Partial Module modGlobal
                         'Only alphabetic  chars are left
                         removeList = "[^a-zA-Z ]"
                 End Select
-                result = removeList
+                result = System.Text.RegularExpressions.Regex.Replace(s, removeList, "")
                 Return result
         End Select
 
@@ -286,6 +286,8 @@ Partial Module modGlobal
 
         ' Flush all graphics changes to the bitmap
         myGraphics.Flush()
+        myGraphics.Dispose()
+        strFormat.Dispose()
 
         ' Now return the bitmap
         Return rptBitmap

@@ -127,6 +127,7 @@ Partial Module modRegistry
          Return GetSetting(ApplicationVersion, "Options", ValueNumber, "")
       Catch ex As Exception
          MsgBox("Get Value Error Caused by: " & ex.Message, MsgBoxStyle.Critical, ApplicationVersion)
+         Return ""
       End Try
    End Function
 

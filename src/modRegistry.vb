@@ -59,8 +59,7 @@ Partial Module modRegistry
             Return _keyValue
         End Get
         Set(ByVal value As String)
-            ' SetValue then overwrites RegistryValue with value, so the name must be assigned
-            ' again before the next KeyValue assignment.
+            _keyValue = value
             SetValue(RegistryValue, value)
         End Set
     End Property
@@ -69,7 +68,7 @@ Partial Module modRegistry
     Private _registryValue As String
 
     ''' <summary>
-    ''' Holds the data passed to the last SetValue call until reassigned.
+    ''' Holds the value name that KeyValue writes under until reassigned.
     ''' </summary>
     Public Property RegistryValue() As String
         Get
@@ -129,16 +128,19 @@ Partial Module modRegistry
     Public Sub DeleteSettingsRegistry()
         'Create a list of the elements
         'Set a dim as a list here
-        Dim allSettings = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("software\AcctAnalyzer").GetValueNames()
+        Dim settingsKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("software\AcctAnalyzer")
+        Dim allSettings = settingsKey.GetValueNames()
+        settingsKey.Close()
 
         'see example at http://stackoverflow.com/questions/1280824/programatically-get-list-of-registry-oldValue-names
+        ' CreateSubKey opens the key writable, which DeleteValue needs, while OpenSubKey above
+        ' opens it read-only. If the key is absent, that OpenSubKey returns Nothing and
+        ' GetValueNames throws before the loop.
+        Dim appKey As RegistryKey = Registry.CurrentUser.CreateSubKey("software\AcctAnalyzer")
         For Each dName As String In allSettings
-            ' CreateSubKey opens the key writable, which DeleteValue needs, while OpenSubKey above
-            ' opens it read-only. If the key is absent, that OpenSubKey returns Nothing and
-            ' GetValueNames throws before the loop.
-            Dim appKey As RegistryKey = Registry.CurrentUser.CreateSubKey("software\AcctAnalyzer")
             appKey.DeleteValue(dName)
         Next
+        appKey.Close()
     End Sub
 
     'The following code configures the Registry entries depending
@@ -199,6 +201,7 @@ Partial Module modRegistry
         Dim allSettingsNames = regSubKey.GetValueNames()
         ' Concatenate this sub key's Settings names with the parent's names
         listOfSettingsNames.AddRange(allSettingsNames)
+        regSubKey.Close()
 
         ' Start looking for sub-sub keys
         For Each oSubKey As String In allSettingsNames

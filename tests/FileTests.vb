@@ -48,4 +48,33 @@ Public Class FileTests
         Directory.Delete(folder, True)
     End Sub
 
+    <Fact>
+    Public Sub FailedReadOrWriteLeavesTheFilesAndTheDataAlone()
+        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        Dim bad = Path.Combine(folder, "bad.bxml")
+        Dim good = Path.Combine(folder, "good.bxml")
+        File.WriteAllText(bad, "not a ledger")
+        Dim main As frmMain = Nothing
+        Ui.Run(Sub()
+                   main = OpenMain()
+                   main.mnuFileOpen.PerformClick()
+                   ' The empty ledger that the failed read leaves calculates without an error.
+                   main.mnuToolsAutoCalculate.PerformClick()
+                   main.mnuToolsRecalculate.PerformClick()
+                   Assert.Equal("0.00", main.TextBoxTotalDebits.Text)
+                   main.mnuFileSave.PerformClick()
+                   main.mnuFileNew.PerformClick()
+                   main.DataSet11.dtLedgerAccounts.FindByNumber(1).Name = "Cash"
+                   File.Delete(good)
+                   Directory.CreateDirectory(good)
+                   main.mnuFileClose.PerformClick()
+               End Sub, Enter(bad, "Open"), Reply("OK"), Reply("Cancel"), Reply("Yes"), Enter(good, "Save"), Reply("Yes"), Reply("OK"))
+        Assert.StartsWith("Open File Error", Ui.Messages(0))
+        Assert.StartsWith("Save File Error", Ui.Messages(3))
+        Assert.Equal("not a ledger", File.ReadAllText(bad))
+        Assert.True(main.FileIsOpen)
+        Assert.Equal("Cash", main.DataSet11.dtLedgerAccounts.FindByNumber(1).Name)
+        Directory.Delete(folder, True)
+    End Sub
+
 End Class

@@ -12,4 +12,10 @@ Public Class MainWindowTests
                End Sub)
     End Sub
 
+    <Fact>
+    Public Sub RemoveNonAlphabeticCharsCleansTheText()
+        Assert.Equal("Cash at", RemoveNonAlphabeticChars("Cash at bank;", CharsToRemove.EndWords))
+        Assert.Equal("Cash2011bxml", RemoveNonAlphabeticChars("Cash 2011.bxml", CharsToRemove.NonAlphaNumericNonFS))
+    End Sub
+
 End Class

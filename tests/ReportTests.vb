@@ -186,4 +186,71 @@ Public Class ReportTests
         Assert.Empty(Application.OpenForms.OfType(Of frmReports))
     End Sub
 
+    <Fact>
+    Public Sub JournalEntryReportWithNoActiveTAccountsListsTheWholeEntry()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName() & ".bxml")
+        Dim report As String = Nothing
+        Ui.Run(Sub()
+                   Dim main = OpenMain()
+                   For Each account As DataSet1.dtLedgerAccountsRow In main.DataSet11.dtLedgerAccounts
+                       account.ActiveTAccount = False
+                   Next
+                   main.DataSet11.WriteXml(file, XmlWriteMode.WriteSchema)
+                   main.mnuFileOpen.PerformClick()
+                   main.mnuEditLedgerAccounts.PerformClick()
+               End Sub, Enter(file, "Open"), Reply("OK"),
+               Sub(f)
+                   Dim ledger = DirectCast(f, frmLedgerAccounts)
+                   ledger.mnuToolsEnterOpeningBalances.PerformClick()
+                   ledger.DataGridView1.Rows(0).Cells("ActiveTAccount").Value = True
+                   ledger.Close()
+               End Sub, Reply("Yes"), Reply("Yes"),
+               Sub(f)
+                   DirectCast(f, frmJournalEntries).ButtonShowDetails.PerformClick()
+                   DirectCast(f, frmJournalEntries).mnuReportsJournalEntry.PerformClick()
+                   report = Shown()
+                   f.Close()
+               End Sub)
+        Assert.Contains("Filter: (EntryNumber = 0)" & vbLf, report)
+        Assert.Equal(50, Lines(report, "DataSetEntries").Length)
+        IO.File.Delete(file)
+    End Sub
+
+    <Fact>
+    Public Sub RunningBalanceRunsAgainWithANewRangeInADayFirstCulture()
+        Dim reports As New List(Of String)
+        Dim range = Function(start As Date) Sub(f As Form)
+                                                Dim dialog = DirectCast(f, frmGLReportStyle)
+                                                dialog.DateTimePickerStart.Value = start
+                                                dialog.ButtonSet.PerformClick()
+                                            End Sub
+        Ui.Run(Sub()
+                   Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+                   Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+                   Try
+                       Dim main = OpenMain()
+                       PostSample(main)
+                       main.mnuBookkeepingPostedJournalEntries.PerformClick()
+                   Finally
+                       Threading.Thread.CurrentThread.CurrentCulture = culture
+                   End Try
+               End Sub, Sub(posted)
+                            DirectCast(posted, frmPostedJournalEntries).mnuViewGeneralLedger.PerformClick()
+                            DirectCast(posted, frmPostedJournalEntries).mnuViewFilterByNumber.PerformClick()
+                            DirectCast(posted, frmPostedJournalEntries).mnuReportsOptions.PerformClick()
+                            posted.Close()
+                        End Sub, Enter("1", "OK"),
+               Sub(form)
+                   Dim f = DirectCast(form, frmReportOptions)
+                   f.DataGridView1.CurrentCell = f.DataGridView1(1, 2)
+                   f.ButtonRun.PerformClick()
+                   reports.Add(Shown())
+                   f.ButtonRun.PerformClick()
+                   reports.Add(Shown())
+                   f.Close()
+               End Sub, range(#2/1/2026#), range(#1/1/2026#))
+        Assert.Equal({"1300", "1200"}, Lines(reports(0), "DataSetPostedEntries").Select(Function(l) l.Split(CChar(vbTab)).Last()))
+        Assert.Equal({"1000", "800", "1300", "1200"}, Lines(reports(1), "DataSetPostedEntries").Select(Function(l) l.Split(CChar(vbTab)).Last()))
+    End Sub
+
 End Class

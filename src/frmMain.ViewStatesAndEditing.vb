@@ -1,5 +1,4 @@
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
 
     Private Sub SetAnalyticalState()
         'establishes the column header based on the Type selected for the particular t-account displayed in the text boxes

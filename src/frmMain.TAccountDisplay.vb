@@ -1,5 +1,4 @@
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Returns True only when at least one account is shown and SetEntriesDataViewFilters reports

@@ -1,7 +1,6 @@
 Imports Microsoft.Reporting.WinForms
 Imports System.IO
 Partial Public Class frmMain
-    Inherits System.Windows.Forms.Form
 
     ''' <summary>
     ''' Recalculates only when both ReadyToCalculate and auto calculate are on. Errors show in a

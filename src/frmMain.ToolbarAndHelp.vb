@@ -9,9 +9,6 @@ Imports System.Data
 Partial Public Class frmMain
 
 
-    Inherits System.Windows.Forms.Form
-
-
     ''' <summary>
     ''' Points each of the nine entry views at one account, where position n in ActiveTAccts drives
     ''' DataViewEntriesAcctN. Accounts past the ninth have no view and are skipped. Views past the

@@ -124,7 +124,7 @@ Public Class frmLedgerAccounts
             Next
             'check collection count to makesure that there are less than the max that can be displayed in T-Analyzer.
             'All ledger accounts with the T-Account field must be the schema can be loaded into the collection.
-            If LedgerAccountCollection.Count > 9 Then
+            If LedgerAccountCollection.Count > frmMain.MaxTAccounts Then
                 MsgBox("Note: The T-Account Schema can only include 9 Ledger Account numbers. [" & LedgerAccountCollection.Count & "] are currently selected!", vbCritical, "Breeze T-Accounts")
                 Exit Sub
             End If
@@ -186,7 +186,7 @@ Public Class frmLedgerAccounts
 
             'Clear the "ActiveTAccount" field to false
             For Each item As DataRowView In Me.BindingSource1
-                DirectCast(item, DataRowView)("ActiveTAccount") = False
+                item("ActiveTAccount") = False
                 ' EndEdit after each row commits the change before moving to the next one.
                 Me.BindingSource1.EndEdit()
             Next item

@@ -36,20 +36,19 @@ Partial Public Class frmMain
             ToolStripProgressBar1.Value = 0
             Application.DoEvents()
 
-            Dim z As Integer
+            Dim acctNumber As Integer
             Dim pos As Integer = 1
             ' Positions are 1-based. Slot n reads item n only when Count >= n; otherwise account
             ' number 0 is footed.
-            If ActiveTAccts.Count >= pos Then z = ActiveTAccts.Item(pos) Else z = 0
+            If ActiveTAccts.Count >= pos Then acctNumber = ActiveTAccts.Item(pos) Else acctNumber = 0
 
-            ' The second argument becomes a Boolean: 0 is False (debits) and 1 is True (credits).
-            Dim h1 As Double = FootLedgerAccount(z, 0)
-            Dim h2 As Double = FootLedgerAccount(z, 1)
-            TxtAcct1_FootDr.Text = FormatNumber(h1, 2)
-            TxtAcct1_FootCR.Text = FormatNumber(h2, 2)
+            Dim footDr1 As Double = FootLedgerAccount(acctNumber, False)
+            Dim footCr1 As Double = FootLedgerAccount(acctNumber, True)
+            TxtAcct1_FootDr.Text = FormatNumber(footDr1, 2)
+            TxtAcct1_FootCR.Text = FormatNumber(footCr1, 2)
             ' The balance goes on the larger side, and a zero balance shows on the Dr side.
             ' Example: Dr 500, Cr 800 gives -300, so BalanceDr is 0.00 and BalanceCr is 300.00.
-            Dim bal As Double = h1 - h2
+            Dim bal As Double = footDr1 - footCr1
             If bal >= 0 Then
                 TxtAcct1_BalanceDr.Text = FormatNumber(bal, 2)
                 TxtAcct1_BalanceCr.Text = FormatNumber(0, 2)
@@ -61,12 +60,12 @@ Partial Public Class frmMain
             Application.DoEvents()
 
             pos = 2
-            If ActiveTAccts.Count >= pos Then z = ActiveTAccts.Item(pos) Else z = 0
-            Dim h3 As Double = FootLedgerAccount(z, 0)
-            Dim h4 As Double = FootLedgerAccount(z, 1)
-            TxtAcct2_FootDr.Text = FormatNumber(h3, 2)
-            TxtAcct2_FootCR.Text = FormatNumber(h4, 2)
-            Dim bal2 As Double = h3 - h4
+            If ActiveTAccts.Count >= pos Then acctNumber = ActiveTAccts.Item(pos) Else acctNumber = 0
+            Dim footDr2 As Double = FootLedgerAccount(acctNumber, False)
+            Dim footCr2 As Double = FootLedgerAccount(acctNumber, True)
+            TxtAcct2_FootDr.Text = FormatNumber(footDr2, 2)
+            TxtAcct2_FootCR.Text = FormatNumber(footCr2, 2)
+            Dim bal2 As Double = footDr2 - footCr2
             If bal2 >= 0 Then
                 TxtAcct2_BalanceDr.Text = FormatNumber(bal2, 2)
                 TxtAcct2_BalanceCr.Text = FormatNumber(0, 2)
@@ -78,12 +77,12 @@ Partial Public Class frmMain
             Application.DoEvents()
 
             pos = 3
-            If ActiveTAccts.Count >= pos Then z = ActiveTAccts.Item(pos) Else z = 0
-            Dim h5 As Double = FootLedgerAccount(z, 0)
-            Dim h6 As Double = FootLedgerAccount(z, 1)
-            TxtAcct3_FootDr.Text = FormatNumber(h5, 2)
-            TxtAcct3_FootCR.Text = FormatNumber(h6, 2)
-            Dim bal3 As Double = h5 - h6
+            If ActiveTAccts.Count >= pos Then acctNumber = ActiveTAccts.Item(pos) Else acctNumber = 0
+            Dim footDr3 As Double = FootLedgerAccount(acctNumber, False)
+            Dim footCr3 As Double = FootLedgerAccount(acctNumber, True)
+            TxtAcct3_FootDr.Text = FormatNumber(footDr3, 2)
+            TxtAcct3_FootCR.Text = FormatNumber(footCr3, 2)
+            Dim bal3 As Double = footDr3 - footCr3
             If bal3 >= 0 Then
                 TxtAcct3_BalanceDr.Text = FormatNumber(bal3, 2)
                 TxtAcct3_BalanceCr.Text = FormatNumber(0, 2)
@@ -95,12 +94,12 @@ Partial Public Class frmMain
             Application.DoEvents()
 
             pos = 4
-            If ActiveTAccts.Count >= pos Then z = ActiveTAccts.Item(pos) Else z = 0
-            Dim h7 As Double = FootLedgerAccount(z, 0)
-            Dim h8 As Double = FootLedgerAccount(z, 1)
-            TxtAcct4_FootDr.Text = FormatNumber(h7, 2)
-            TxtAcct4_FootCR.Text = FormatNumber(h8, 2)
-            Dim bal4 As Double = h7 - h8
+            If ActiveTAccts.Count >= pos Then acctNumber = ActiveTAccts.Item(pos) Else acctNumber = 0
+            Dim footDr4 As Double = FootLedgerAccount(acctNumber, False)
+            Dim footCr4 As Double = FootLedgerAccount(acctNumber, True)
+            TxtAcct4_FootDr.Text = FormatNumber(footDr4, 2)
+            TxtAcct4_FootCR.Text = FormatNumber(footCr4, 2)
+            Dim bal4 As Double = footDr4 - footCr4
             If bal4 >= 0 Then
                 TxtAcct4_BalanceDr.Text = FormatNumber(bal4, 2)
                 TxtAcct4_BalanceCr.Text = FormatNumber(0, 2)
@@ -112,12 +111,12 @@ Partial Public Class frmMain
             Application.DoEvents()
 
             pos = 5
-            If ActiveTAccts.Count >= pos Then z = ActiveTAccts.Item(pos) Else z = 0
-            Dim h9 As Double = FootLedgerAccount(z, 0)
-            Dim h10 As Double = FootLedgerAccount(z, 1)
-            TxtAcct5_FootDr.Text = FormatNumber(h9, 2)
-            TxtAcct5_FootCR.Text = FormatNumber(h10, 2)
-            Dim bal5 As Double = h9 - h10
+            If ActiveTAccts.Count >= pos Then acctNumber = ActiveTAccts.Item(pos) Else acctNumber = 0
+            Dim footDr5 As Double = FootLedgerAccount(acctNumber, False)
+            Dim footCr5 As Double = FootLedgerAccount(acctNumber, True)
+            TxtAcct5_FootDr.Text = FormatNumber(footDr5, 2)
+            TxtAcct5_FootCR.Text = FormatNumber(footCr5, 2)
+            Dim bal5 As Double = footDr5 - footCr5
             If bal5 >= 0 Then
                 TxtAcct5_BalanceDr.Text = FormatNumber(bal5, 2)
                 TxtAcct5_BalanceCr.Text = FormatNumber(0, 2)
@@ -129,12 +128,12 @@ Partial Public Class frmMain
             Application.DoEvents()
 
             pos = 6
-            If ActiveTAccts.Count >= pos Then z = ActiveTAccts.Item(pos) Else z = 0
-            Dim h11 As Double = FootLedgerAccount(z, 0)
-            Dim h12 As Double = FootLedgerAccount(z, 1)
-            TxtAcct6_FootDr.Text = FormatNumber(h11, 2)
-            TxtAcct6_FootCR.Text = FormatNumber(h12, 2)
-            Dim bal6 As Double = h11 - h12
+            If ActiveTAccts.Count >= pos Then acctNumber = ActiveTAccts.Item(pos) Else acctNumber = 0
+            Dim footDr6 As Double = FootLedgerAccount(acctNumber, False)
+            Dim footCr6 As Double = FootLedgerAccount(acctNumber, True)
+            TxtAcct6_FootDr.Text = FormatNumber(footDr6, 2)
+            TxtAcct6_FootCR.Text = FormatNumber(footCr6, 2)
+            Dim bal6 As Double = footDr6 - footCr6
             If bal6 >= 0 Then
                 TxtAcct6_BalanceDr.Text = FormatNumber(bal6, 2)
                 TxtAcct6_BalanceCr.Text = FormatNumber(0, 2)
@@ -146,12 +145,12 @@ Partial Public Class frmMain
             Application.DoEvents()
 
             pos = 7
-            If ActiveTAccts.Count >= pos Then z = ActiveTAccts.Item(pos) Else z = 0
-            Dim h13 As Double = FootLedgerAccount(z, 0)
-            Dim h14 As Double = FootLedgerAccount(z, 1)
-            TxtAcct7_FootDr.Text = FormatNumber(h13, 2)
-            TxtAcct7_FootCR.Text = FormatNumber(h14, 2)
-            Dim bal7 As Double = h13 - h14
+            If ActiveTAccts.Count >= pos Then acctNumber = ActiveTAccts.Item(pos) Else acctNumber = 0
+            Dim footDr7 As Double = FootLedgerAccount(acctNumber, False)
+            Dim footCr7 As Double = FootLedgerAccount(acctNumber, True)
+            TxtAcct7_FootDr.Text = FormatNumber(footDr7, 2)
+            TxtAcct7_FootCR.Text = FormatNumber(footCr7, 2)
+            Dim bal7 As Double = footDr7 - footCr7
             If bal7 >= 0 Then
                 TxtAcct7_BalanceDr.Text = FormatNumber(bal7, 2)
                 TxtAcct7_BalanceCr.Text = FormatNumber(0, 2)
@@ -163,12 +162,12 @@ Partial Public Class frmMain
             Application.DoEvents()
 
             pos = 8
-            If ActiveTAccts.Count >= pos Then z = ActiveTAccts.Item(pos) Else z = 0
-            Dim h15 As Double = FootLedgerAccount(z, 0)
-            Dim h16 As Double = FootLedgerAccount(z, 1)
-            TxtAcct8_FootDr.Text = FormatNumber(h15, 2)
-            TxtAcct8_FootCR.Text = FormatNumber(h16, 2)
-            Dim bal8 As Double = h15 - h16
+            If ActiveTAccts.Count >= pos Then acctNumber = ActiveTAccts.Item(pos) Else acctNumber = 0
+            Dim footDr8 As Double = FootLedgerAccount(acctNumber, False)
+            Dim footCr8 As Double = FootLedgerAccount(acctNumber, True)
+            TxtAcct8_FootDr.Text = FormatNumber(footDr8, 2)
+            TxtAcct8_FootCR.Text = FormatNumber(footCr8, 2)
+            Dim bal8 As Double = footDr8 - footCr8
             If bal8 >= 0 Then
                 TxtAcct8_BalanceDr.Text = FormatNumber(bal8, 2)
                 TxtAcct8_BalanceCr.Text = FormatNumber(0, 2)
@@ -180,12 +179,12 @@ Partial Public Class frmMain
             Application.DoEvents()
 
             pos = 9
-            If ActiveTAccts.Count >= pos Then z = ActiveTAccts.Item(pos) Else z = 0
-            Dim h17 As Double = FootLedgerAccount(z, 0)
-            Dim h18 As Double = FootLedgerAccount(z, 1)
-            TxtAcct9_FootDr.Text = FormatNumber(h17, 2)
-            TxtAcct9_FootCR.Text = FormatNumber(h18, 2)
-            Dim bal9 As Double = h17 - h18
+            If ActiveTAccts.Count >= pos Then acctNumber = ActiveTAccts.Item(pos) Else acctNumber = 0
+            Dim footDr9 As Double = FootLedgerAccount(acctNumber, False)
+            Dim footCr9 As Double = FootLedgerAccount(acctNumber, True)
+            TxtAcct9_FootDr.Text = FormatNumber(footDr9, 2)
+            TxtAcct9_FootCR.Text = FormatNumber(footCr9, 2)
+            Dim bal9 As Double = footDr9 - footCr9
             If bal9 >= 0 Then
                 TxtAcct9_BalanceDr.Text = FormatNumber(bal9, 2)
                 TxtAcct9_BalanceCr.Text = FormatNumber(0, 2)
@@ -247,15 +246,15 @@ Partial Public Class frmMain
             Dim expenses As Double
             sum = DataSet11.dtAccountTypes.Compute("Sum(Value)", "Type = '" & cAccountTypes(5) & "'") 'Expense (Dr Cr)
             expenses = If(IsDBNull(sum), 0, sum)
-            Dim equity1 As Double
+            Dim totalEquity As Double
             ' Expenses are debits, so they reduce equity. Example: equity -1000, revenue -300,
             ' expenses 200 sum to -1100, shown as 1100.
-            equity1 = equity + revenue + expenses
-            equity1 = equity1 * -1
-            TxtAcctEquationEquity.Text = FormatNumber(equity1, 2)
+            totalEquity = equity + revenue + expenses
+            totalEquity = totalEquity * -1
+            TxtAcctEquationEquity.Text = FormatNumber(totalEquity, 2)
 
             'Net Difference
-            Dim net As Double = assets - (liabs + equity1)
+            Dim net As Double = assets - (liabs + totalEquity)
             TxtAcctEquationNet.Text = FormatNumber(net, 2)
             If net = 0 Then
                 TxtAcctEquationNet.ForeColor = Color.DarkGreen
@@ -329,7 +328,7 @@ Partial Public Class frmMain
                 sum = DataSet11.dtEntries.Compute("Sum(Debit)", "AccountNumber = " & TAcctNumber)
             End If
             ' Sum over no matching rows yields DBNull, which is mapped to 0 here.
-            If IsDBNull(sum) Then sum = 0 Else sum = CDbl(sum)
+            If IsDBNull(sum) Then sum = 0
             FootLedgerAccount = CDbl(sum)
         Catch ex As Exception
             FootLedgerAccount = 0

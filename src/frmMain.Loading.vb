@@ -1,5 +1,3 @@
-Imports System.IO
-
 Partial Public Class frmMain
 
     Public cAccountTypes As New Collection
@@ -83,8 +81,7 @@ Partial Public Class frmMain
 
             ' The left pane is sized to the three T-account group boxes plus a 100 pixel margin,
             ' then fixed so the user cannot move it.
-            Dim iWidth As Integer = GroupBoxAcct1.Width + GroupBoxAcct2.Width + GroupBoxAcct3.Width + 100
-            SplitContainer1.SplitterDistance = iWidth
+            SplitContainer1.SplitterDistance = GroupBoxAcct1.Width + GroupBoxAcct2.Width + GroupBoxAcct3.Width + 100
             SplitContainer1.IsSplitterFixed = True
 
             ShowStartupOptions = StartupOptions()

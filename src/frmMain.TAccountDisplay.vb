@@ -32,7 +32,7 @@ Partial Public Class frmMain
                     End If
                     ' The check runs after every row, so the loop stops as soon as a tenth number
                     ' has gone in, and later rows are never read.
-                    If ActiveTAccts.Count > 9 Then
+                    If ActiveTAccts.Count > MaxTAccounts Then
                         ExeedsMaxDisplay = True
                         Exit For
                     End If
@@ -438,7 +438,7 @@ Partial Public Class frmMain
     Private Function ChangeAccountDisplay(ByVal AccountNumber As Integer, ByVal GroupBoxNumber As Integer) As Boolean
         'Displays account name of t-accounts selected for display in the multiple t-account table display
         Try
-            Dim aDataView As DataGridView = cDataGrids.Item(GroupBoxNumber)             'Ledger Data View
+            Dim aDataGrid As DataGridView = cDataGrids.Item(GroupBoxNumber)             'Ledger Data Grid
             Dim aRow As DataSet1.dtLedgerAccountsRow = DataSet11.dtLedgerAccounts.FindByNumber(AccountNumber)
             If Not aRow Is Nothing Then
                 Select Case GroupBoxNumber

@@ -2,7 +2,7 @@ Partial Public Class frmMain
 
     Private Sub SetAnalyticalState()
         'establishes the column header based on the Type selected for the particular t-account displayed in the text boxes
-        Dim dgViews As DataGridView
+        Dim dgView As DataGridView
         Dim tAcctNumber As Integer = 1
         Dim tAcctType As String = "Asset"
         Try
@@ -14,11 +14,11 @@ Partial Public Class frmMain
             ' DoEvents lets the wait cursor and status text repaint before the loop blocks the UI
             ' thread.
             Application.DoEvents()
-            For Each dgViews In cDataGrids  'set the initial analytical state based on the T-Account Type 
+            For Each dgView In cDataGrids  'set the initial analytical state based on the T-Account Type 
                 ' Grid names must end in a digit from 1 to 9, and only the last character is read.
                 ' A non-digit throws, skipping the remaining grids. A number outside 1 to 9 reuses
                 ' the previous grid's type, starting with "Asset".
-                tAcctNumber = CInt(Strings.Right(dgViews.Name, 1))
+                tAcctNumber = CInt(Strings.Right(dgView.Name, 1))
                 Select Case tAcctNumber
                     Case 1
                         tAcctType = TxtAcct1_Type.Text
@@ -39,7 +39,7 @@ Partial Public Class frmMain
                     Case 9
                         tAcctType = TxtAcct9_Type.Text
                 End Select
-                SetDataGridAnalyticalState(dgViews, tAcctType, Me.DataGridDebitColIndex, Me.DataGridCreditColIndex)
+                SetDataGridAnalyticalState(dgView, tAcctType, Me.DataGridDebitColIndex, Me.DataGridCreditColIndex)
             Next
 
         Catch ex As Exception

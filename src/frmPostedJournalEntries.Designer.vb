@@ -28,7 +28,7 @@ Partial Class frmPostedJournalEntries
         Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
         Dim DataGridViewCellStyle5 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle
-        Dim ComponentResourceManager As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmPostedJournalEntries))
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmPostedJournalEntries))
         Me.DataSet11 = New TAcctAnalyzer.DataSet1
         Me.DataGridView1 = New System.Windows.Forms.DataGridView
         Me.IDDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn
@@ -416,7 +416,7 @@ Partial Class frmPostedJournalEntries
         'ToolStripButtonViewAllEntries
         '
         Me.ToolStripButtonViewAllEntries.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButtonViewAllEntries.Image = CType(ComponentResourceManager.GetObject("ToolStripButtonViewAllEntries.Image"), System.Drawing.Image)
+        Me.ToolStripButtonViewAllEntries.Image = CType(resources.GetObject("ToolStripButtonViewAllEntries.Image"), System.Drawing.Image)
         Me.ToolStripButtonViewAllEntries.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButtonViewAllEntries.Name = "ToolStripButtonViewAllEntries"
         Me.ToolStripButtonViewAllEntries.Size = New System.Drawing.Size(23, 22)
@@ -430,7 +430,7 @@ Partial Class frmPostedJournalEntries
         'ToolStripButtonViewGeneralJournal
         '
         Me.ToolStripButtonViewGeneralJournal.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButtonViewGeneralJournal.Image = CType(ComponentResourceManager.GetObject("ToolStripButtonViewGeneralJournal.Image"), System.Drawing.Image)
+        Me.ToolStripButtonViewGeneralJournal.Image = CType(resources.GetObject("ToolStripButtonViewGeneralJournal.Image"), System.Drawing.Image)
         Me.ToolStripButtonViewGeneralJournal.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButtonViewGeneralJournal.Name = "ToolStripButtonViewGeneralJournal"
         Me.ToolStripButtonViewGeneralJournal.Size = New System.Drawing.Size(23, 22)
@@ -439,7 +439,7 @@ Partial Class frmPostedJournalEntries
         'ToolStripButtonViewGeneralLedger
         '
         Me.ToolStripButtonViewGeneralLedger.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButtonViewGeneralLedger.Image = CType(ComponentResourceManager.GetObject("ToolStripButtonViewGeneralLedger.Image"), System.Drawing.Image)
+        Me.ToolStripButtonViewGeneralLedger.Image = CType(resources.GetObject("ToolStripButtonViewGeneralLedger.Image"), System.Drawing.Image)
         Me.ToolStripButtonViewGeneralLedger.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButtonViewGeneralLedger.Name = "ToolStripButtonViewGeneralLedger"
         Me.ToolStripButtonViewGeneralLedger.Size = New System.Drawing.Size(23, 22)
@@ -453,7 +453,7 @@ Partial Class frmPostedJournalEntries
         'ToolStripButtonFilterByNumber
         '
         Me.ToolStripButtonFilterByNumber.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButtonFilterByNumber.Image = CType(ComponentResourceManager.GetObject("ToolStripButtonFilterByNumber.Image"), System.Drawing.Image)
+        Me.ToolStripButtonFilterByNumber.Image = CType(resources.GetObject("ToolStripButtonFilterByNumber.Image"), System.Drawing.Image)
         Me.ToolStripButtonFilterByNumber.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButtonFilterByNumber.Name = "ToolStripButtonFilterByNumber"
         Me.ToolStripButtonFilterByNumber.Size = New System.Drawing.Size(23, 22)
@@ -467,7 +467,7 @@ Partial Class frmPostedJournalEntries
         'ToolStripButtonHelp
         '
         Me.ToolStripButtonHelp.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripButtonHelp.Image = CType(ComponentResourceManager.GetObject("ToolStripButtonHelp.Image"), System.Drawing.Image)
+        Me.ToolStripButtonHelp.Image = CType(resources.GetObject("ToolStripButtonHelp.Image"), System.Drawing.Image)
         Me.ToolStripButtonHelp.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ToolStripButtonHelp.Name = "ToolStripButtonHelp"
         Me.ToolStripButtonHelp.Size = New System.Drawing.Size(23, 22)
@@ -603,7 +603,7 @@ Partial Class frmPostedJournalEntries
         Me.Controls.Add(Me.StatusStrip1)
         Me.Controls.Add(Me.ToolStrip1)
         Me.Controls.Add(Me.MenuStrip1)
-        Me.Icon = CType(ComponentResourceManager.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MainMenuStrip = Me.MenuStrip1
         Me.Name = "frmPostedJournalEntries"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

@@ -338,7 +338,7 @@ Public Class frmPostedJournalEntries
     End Function
 
     Private Function SetFilterbyNumber(ByVal TurnOn As Boolean) As Boolean
-        Dim No As Object
+        Dim enteredNumber As Object
         Dim s As String
         Try
             ' The prompt wording follows the view: ledger view filters by account number, the
@@ -350,11 +350,11 @@ Public Class frmPostedJournalEntries
             End If
 
             If TurnOn Then
-                No = InputBox("Enter a valid " & s & " Number to Filter by. An Invalid entry or Cancel will result in a no Filter set.", "Filter by Number")
+                enteredNumber = InputBox("Enter a valid " & s & " Number to Filter by. An Invalid entry or Cancel will result in a no Filter set.", "Filter by Number")
                 ' Cancel and non-numeric input land here and return False, so the menu check is
                 ' never set. The Finally block still runs Calculate on this early exit.
-                If IsNumeric(No) Then
-                    mActiveFilterNumber = CInt(No)
+                If IsNumeric(enteredNumber) Then
+                    mActiveFilterNumber = CInt(enteredNumber)
                     Select Case mViewType
                         Case ViewTypes.GeneralJournal
                             ' The journal view's filter is already "EntryNumber > 0" from

@@ -137,22 +137,18 @@ Public Class frmReportOptions
                             rOGUICell.Value = TextBoxValue.Text
                         Next
                     Case RadioButtonDefaultDate.Checked
-                        Dim ac As Integer
                         Dim c As Integer
                         Dim rReportName As String
-                        Dim rDateLine As String
-                        ac = rOGUICell.ColumnIndex
                         For c = 0 To DataGridView1.Rows.Count - 1
                             'get the name of the corresponding report:
                             rOGUICell = DataGridView1(1, c) 'obtain a new current cell pointer in the Report Name Column
                             rReportName = rOGUICell.Value
 
                             rOGUICell = DataGridView1(3, c) 'obtain a new current cell pointer in the Date Line Column
-                            rDateLine = DefaultReportDateLine(rReportName, False)
                             ' Default Date mode ignores the current column and always writes to
                             ' column 3, the Date Line. Each row gets its report's default date
                             ' line, a space, and then the typed value.
-                            rOGUICell.Value = rDateLine & " " & TextBoxValue.Text
+                            rOGUICell.Value = DefaultReportDateLine(rReportName, False) & " " & TextBoxValue.Text
                         Next
                     Case Else '"Current Cell"
                         rOGUICell.Value = TextBoxValue.Text
@@ -245,10 +241,8 @@ Public Class frmReportOptions
         End Try
     End Sub
     Public Sub RunGeneralJournal()
-        Dim rFilterString As String
         Dim rReportSettings As ReportSettings
         Try
-            rFilterString = ""
             Dim vMessage As String
             ' General Journal is refused only in the General Ledger view. Every other view is
             ' allowed.
@@ -260,8 +254,6 @@ Public Class frmReportOptions
                 Exit Sub
             End If
 
-            rFilterString = mFilter
-
             'report parameters:
             rReportSettings.ReportHeaderLine = mHeaderLine
             rReportSettings.ReportDateLine = mDateLine
@@ -271,7 +263,7 @@ Public Class frmReportOptions
             ' This name must equal the dataset name declared inside the embedded rdlc, or the
             ' report has no data.
             rReportSettings.ReportDataSourceName = "DataSetPostedEntries" 'name assigned to the datasource within the report
-            rReportSettings.ReportFilter = rFilterString
+            rReportSettings.ReportFilter = mFilter
             rReportSettings.ReportSort = "EntryNumber, AccountNumber"
             rReportSettings.ReportEmbeddedRdlc = "TAcctAnalyzer.GeneralJournal.rdlc"
 
@@ -287,11 +279,9 @@ Public Class frmReportOptions
         End Try
     End Sub
     Public Sub RunGeneralLedgerSummary()
-        Dim rFilterString As String
         Dim rReportSettings As ReportSettings
 
         Try
-            rFilterString = ""
             Dim vMessage As String
             ' Both ledger reports require the General Ledger view.
             If mView <> frmPostedJournalEntries.ViewTypes.GeneralLedger Then
@@ -302,8 +292,6 @@ Public Class frmReportOptions
                 Exit Sub
             End If
 
-            rFilterString = mFilter
-
             'report parameters:
             rReportSettings.ReportHeaderLine = mHeaderLine
             rReportSettings.ReportDateLine = mDateLine
@@ -313,7 +301,7 @@ Public Class frmReportOptions
             rReportSettings.ReportDataSourceName = "DataSetPostedEntries" 'name assigned to the datasource within the report
             rReportSettings.ReportRelatedDataTable = frmMain.DataSet11.Tables("dtLedgerAccounts")
             rReportSettings.ReportRelatedDataSourceName = "DataSetLedgerAccounts"
-            rReportSettings.ReportFilter = rFilterString
+            rReportSettings.ReportFilter = mFilter
             rReportSettings.ReportSort = " AccountNumber, EntryNumber"
             rReportSettings.ReportEmbeddedRdlc = "TAcctAnalyzer.GeneralLedgerSummary.rdlc"
 
@@ -327,18 +315,16 @@ Public Class frmReportOptions
         End Try
     End Sub
     Public Sub RunGeneralLedgerRunningBalance()
-        Dim frmProcessing As New frmProcessing
+        Dim processingForm As New frmProcessing
         Dim rFilterString As String
         Dim rSortString As String
         Dim openBalance As Double
         Dim openingDebit As Double
-        Dim openingCredit As Double
         Try
             rFilterString = ""
             rSortString = ""
             openBalance = 0
             openingDebit = 0
-            openingCredit = 0
             Dim vMessage As String
             If mView <> frmPostedJournalEntries.ViewTypes.GeneralLedger Then
                 'do not allow
@@ -357,8 +343,8 @@ Public Class frmReportOptions
             Me.Cursor = Cursors.WaitCursor
 
             'open a new form that tells the user to wait for the Running Balance report to calculate
-            frmProcessing.lblProcessing.Text = "Preparing data for report ..."
-            frmProcessing.Show()
+            processingForm.lblProcessing.Text = "Preparing data for report ..."
+            processingForm.Show()
             Application.DoEvents()
 
             'obtain date range entries from dt_Posted and add a rowfilter:
@@ -404,19 +390,18 @@ Public Class frmReportOptions
             Dim i As Integer 'i = row index within the dataview object
             Dim M As Integer 'M = account type multipler
             If IsDate(dFirst) Then
-                dFirst = CDate(dFirst)
                 ' The opening balance is the sum of all Values for the account dated before the
                 ' chosen start. It is only computed when the earliest entry precedes the start;
                 ' otherwise it stays 0.
                 If dFirst < DateRangeStart Then
-                    Dim rFilterObject As Object
+                    Dim priorSum As Object
                     Dim rFilter As String
                     rFilter = "AccountNumber = " & mFilterbyAccountNumber & " And SortDate < #" & DateRangeStart.ToString(Globalization.CultureInfo.InvariantCulture) & "#"
-                    rFilterObject = frmMain.DataSet11.dtEntries_Posted.Compute("Sum(Value)", rFilter)
+                    priorSum = frmMain.DataSet11.dtEntries_Posted.Compute("Sum(Value)", rFilter)
                     ' Sum over no matching rows yields DBNull, which fails IsNumeric and leaves
                     ' openBalance at 0.
-                    If IsNumeric(rFilterObject) Then
-                        openBalance = rFilterObject
+                    If IsNumeric(priorSum) Then
+                        openBalance = priorSum
                     End If
                 End If
             End If
@@ -443,16 +428,16 @@ Public Class frmReportOptions
 
             'replaces the rownumber loop with a DataView object:
             Dim dvRow As DataRowView
-            Dim ValueObj As Double
+            Dim entryValue As Double
             ' This walks the view in sort order and adds each Value times M to a running total,
             ' writing it to Balance. Editing through the DataRowView changes the rows of
             ' dtEntries_Posted itself. For example, an opening of 100 with Values 50 and -30 and M
             ' = 1 gives balances 150 and 120.
             For i = 0 To dataView.Count - 1
                 dvRow = dataView.Item(i)
-                ValueObj = dvRow.Item("Value")
-                ValueObj *= M
-                openBalance += ValueObj
+                entryValue = dvRow.Item("Value")
+                entryValue *= M
+                openBalance += entryValue
                 dvRow.BeginEdit()
                 dvRow.Item("Balance") = openBalance
                 dvRow.EndEdit()
@@ -460,7 +445,7 @@ Public Class frmReportOptions
             'all rows are now updated
 
             Me.Cursor = Cursors.Default
-            frmProcessing.Close()
+            processingForm.Close()
             Application.DoEvents()
 
             rFilterString = dataView.RowFilter
@@ -468,29 +453,29 @@ Public Class frmReportOptions
             'report parameters:
             Dim uniqueParameters As Collection
 
-            Dim l_paramName As UniqueReportParamater
+            Dim reportParameter As UniqueReportParamater
 
             uniqueParameters = New Collection()
 
-            l_paramName.Name = "HeaderName"
-            l_paramName.Value = mHeaderLine
-            uniqueParameters.Add(l_paramName)
-            l_paramName.Name = "HeaderDate"
-            l_paramName.Value = mDateLine
-            uniqueParameters.Add(l_paramName)
-            l_paramName.Name = "Filter"
-            l_paramName.Value = rFilterString
-            uniqueParameters.Add(l_paramName)
-            l_paramName.Name = "Sort"
-            l_paramName.Value = rSortString
-            uniqueParameters.Add(l_paramName)
-            l_paramName.Name = "RegionalLanguageTag"
+            reportParameter.Name = "HeaderName"
+            reportParameter.Value = mHeaderLine
+            uniqueParameters.Add(reportParameter)
+            reportParameter.Name = "HeaderDate"
+            reportParameter.Value = mDateLine
+            uniqueParameters.Add(reportParameter)
+            reportParameter.Name = "Filter"
+            reportParameter.Value = rFilterString
+            uniqueParameters.Add(reportParameter)
+            reportParameter.Name = "Sort"
+            reportParameter.Value = rSortString
+            uniqueParameters.Add(reportParameter)
+            reportParameter.Name = "RegionalLanguageTag"
             ' The language tag is fixed to en-US whatever the machine's regional settings.
-            l_paramName.Value = "en-US"
-            uniqueParameters.Add(l_paramName)
-            l_paramName.Name = "OpeningBalance"
-            l_paramName.Value = openingDebit.ToString
-            uniqueParameters.Add(l_paramName)
+            reportParameter.Value = "en-US"
+            uniqueParameters.Add(reportParameter)
+            reportParameter.Name = "OpeningBalance"
+            reportParameter.Value = openingDebit.ToString
+            uniqueParameters.Add(reportParameter)
 
             Dim rReportSettings As ReportSettings
             rReportSettings.UniqueReportParameters = uniqueParameters
@@ -515,7 +500,7 @@ Public Class frmReportOptions
         Finally
             ' This runs on every exit path after the processing form was shown, including the
             ' cancelled date dialog and the unknown account.
-            frmProcessing.Close()
+            processingForm.Close()
             Me.Cursor = Cursors.Default
         End Try
     End Sub
@@ -560,7 +545,7 @@ Public Class frmReportOptions
         Dim filterString As String
         Dim netIncome As Double
         Dim rReportParameters As Collection
-        Dim rParamName As UniqueReportParamater
+        Dim rParameter As UniqueReportParamater
         Dim rReportSettings As ReportSettings
 
         Try
@@ -583,26 +568,26 @@ Public Class frmReportOptions
             ' conversion to Double then fails into the Catch.
             rReportParameters = New Collection()
 
-            rParamName.Name = "HeaderName"
-            rParamName.Value = mHeaderLine
-            rReportParameters.Add(rParamName)
-            rParamName.Name = "HeaderDate"
-            rParamName.Value = mDateLine
-            rReportParameters.Add(rParamName)
-            rParamName.Name = "Filter"
-            rParamName.Value = filterString
-            rReportParameters.Add(rParamName)
-            rParamName.Name = "Sort"
+            rParameter.Name = "HeaderName"
+            rParameter.Value = mHeaderLine
+            rReportParameters.Add(rParameter)
+            rParameter.Name = "HeaderDate"
+            rParameter.Value = mDateLine
+            rReportParameters.Add(rParameter)
+            rParameter.Name = "Filter"
+            rParameter.Value = filterString
+            rReportParameters.Add(rParameter)
+            rParameter.Name = "Sort"
             ' This value must stay the same as ReportSort below, since the report receives the
             ' order both as a parameter and as the sort.
-            rParamName.Value = "Type, Number"
-            rReportParameters.Add(rParamName)
-            rParamName.Name = "RegionalLanguageTag"
-            rParamName.Value = "en-US"
-            rReportParameters.Add(rParamName)
-            rParamName.Name = "NetIncome"
-            rParamName.Value = netIncome.ToString
-            rReportParameters.Add(rParamName)
+            rParameter.Value = "Type, Number"
+            rReportParameters.Add(rParameter)
+            rParameter.Name = "RegionalLanguageTag"
+            rParameter.Value = "en-US"
+            rReportParameters.Add(rParameter)
+            rParameter.Name = "NetIncome"
+            rParameter.Value = netIncome.ToString
+            rReportParameters.Add(rParameter)
 
             'report parameters:
             rReportSettings.UniqueReportParameters = rReportParameters
@@ -663,9 +648,7 @@ Public Class frmReportOptions
     ''' </summary>
     Private Sub RadioButtonDefaultDate_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonDefaultDate.CheckedChanged
         If RadioButtonDefaultDate.Checked = True Then
-            Dim s As String
-            s = "December 31, " & Now.Year.ToString
-            TextBoxValue.Text = s
+            TextBoxValue.Text = "December 31, " & Now.Year.ToString
         End If
     End Sub
     Private Sub RadioButtonCurrentCell_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonCurrentCell.CheckedChanged

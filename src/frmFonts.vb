@@ -4,7 +4,6 @@ Public Class frmFonts
     Inherits System.Windows.Forms.Form
 
     Public FontDisplay As Font
-    Public RptFontSize As Single
     Public RptPenColor As Pen
 
 End Class

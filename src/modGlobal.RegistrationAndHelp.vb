@@ -1,6 +1,4 @@
 Imports System.IO
-Imports System.IO.Directory
-Imports System.Reflection
 
 Partial Module modGlobal
 
@@ -58,7 +56,7 @@ Partial Module modGlobal
          Dim PrtOpt As Microsoft.VisualBasic.PowerPacks.Printing.PrintForm.PrintOption
          PrtD.PrinterSettings.DefaultPageSettings.Landscape = True
 
-         PrtOpt = 0 Or Microsoft.VisualBasic.PowerPacks.Printing.PrintForm.PrintOption.FullWindow
+         PrtOpt = Microsoft.VisualBasic.PowerPacks.Printing.PrintForm.PrintOption.FullWindow
 
          Dim PrtFrm As New Microsoft.VisualBasic.PowerPacks.Printing.PrintForm
 

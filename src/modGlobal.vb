@@ -1,4 +1,3 @@
-Imports Microsoft.VisualBasic.PowerPacks
 Imports System.Drawing.Printing
 Imports System.IO
 
@@ -38,7 +37,7 @@ Partial Module modGlobal
     Public gCloseNotebook As Boolean  '16Jan2011, Added this flag to prevent a reset after closing
     Public gCloseApp As Boolean
 
-    Public gObjectquity As Integer = 255  '28Oct2010, holds the current transparency value for objects
+    Public gObjectOpacity As Integer = 255  '28Oct2010, holds the current transparency value for objects
 
     '28Oct2010, This enum is used to select the object to be added to the frmMain paintbox
     Public Enum AcctNetObject
@@ -105,8 +104,6 @@ Partial Module modGlobal
     Public Function RemoveNonAlphabeticChars(ByVal s As String, ByVal p As CharsToRemove) As String
         ' Apart from EndWords, this removes from s the characters that the chosen mode's
         ' regular-expression pattern matches.
-        Dim result As String
-
         Select Case p
             Case Is = CharsToRemove.EndWords
 
@@ -115,8 +112,7 @@ Partial Module modGlobal
 
                 'Next reduce to the last space, word
                 s = s.Remove(s.LastIndexOf(" "))  'Remove the last word
-                result = s
-                Return result
+                Return s
             Case Else
                 Dim removeList As String = ""
                 Select Case p
@@ -142,8 +138,7 @@ Partial Module modGlobal
                         'Only alphabetic  chars are left
                         removeList = "[^a-zA-Z ]"
                 End Select
-                result = System.Text.RegularExpressions.Regex.Replace(s, removeList, "")
-                Return result
+                Return System.Text.RegularExpressions.Regex.Replace(s, removeList, "")
         End Select
 
 
@@ -179,7 +174,7 @@ Partial Module modGlobal
     Public Function ParseFileNameFromString(ByVal Fstr As String) As String
 
         Dim TempFilename As String
-        Dim sepChar As Char = Convert.ToChar(Path.DirectorySeparatorChar)
+        Dim sepChar As Char = Path.DirectorySeparatorChar
 
         ' A trailing separator marks a directory path, which gives an empty string.
         If Fstr.EndsWith(sepChar) Then
@@ -212,7 +207,7 @@ Partial Module modGlobal
 
         ' Everything from the last separator on is dropped: "C:\Books\cash.tab" becomes
         ' "C:\Books". Without a separator LastIndexOf gives -1 and Remove throws.
-        Dim sepChar As Char = Convert.ToChar(Path.DirectorySeparatorChar)
+        Dim sepChar As Char = Path.DirectorySeparatorChar
 
         'First strip the Filename, and return only the directory string
 
@@ -248,13 +243,11 @@ Partial Module modGlobal
 
         ' DirectionVertical makes the title run down the page instead of across it.
         Dim strFormat As New StringFormat(StringFormatFlags.DirectionVertical)
-        Dim r As Rectangle
 
         '6OCt2010, Create the font used om the report, comes from the Font form
         '8OCt2010, Use the user selected Font in the Reports (frmFonts).
-        Dim tf As Font = frmFonts.FontDisplay
-        Dim tfs As Single = frmFonts.RptFontSize
-        Dim ptfg As Pen = frmFonts.RptPenColor
+        Dim titleFont As Font = frmFonts.FontDisplay
+        Dim borderPen As Pen = frmFonts.RptPenColor
 
         ' 24bpp has no alpha channel, and Clear below paints it white; rptW and rptHt must be
         ' positive or the Bitmap constructor throws.
@@ -271,18 +264,14 @@ Partial Module modGlobal
 
         'Draw the Top border at 1/2 of thick line width.
         'The graphics line used here is a tri-line, the middle line must be 1/2 the set line width
-        myGraphics.DrawLine(ptfg, 0, 4, rptW, 4)
+        myGraphics.DrawLine(borderPen, 0, 4, rptW, 4)
 
         '5OCt2010, Add the Report Title at the Lower Left Corner in Large Font
         'Set the point of origin
         Dim TitleXY As PointF = New PointF(8, 5)
 
         'Draw the report Title
-        myGraphics.DrawString(title, tf, Brushes.Black, TitleXY, strFormat)
-
-        r = New Rectangle(0, 0, 30, 30)
-
-        r = New Rectangle(70, 40, rptW - 200, 20)
+        myGraphics.DrawString(title, titleFont, Brushes.Black, TitleXY, strFormat)
 
         ' Flush all graphics changes to the bitmap
         myGraphics.Flush()

@@ -113,18 +113,18 @@ Partial Module modRegistry
    End Function
 
 
-   Public Sub SetValue(ByVal ValueNumber As String, ByVal TheValue As String)
+   Public Sub SetValue(ByVal ValueName As String, ByVal TheValue As String)
       Try
-         SaveSetting(ApplicationVersion, "Options", ValueNumber, TheValue)
+         SaveSetting(ApplicationVersion, "Options", ValueName, TheValue)
       Catch ex As Exception
          MsgBox("Set Value  Error Caused by: " & ex.Message, MsgBoxStyle.Critical, ApplicationVersion)
       End Try
    End Sub
 
 
-   Public Function GetValue(ByVal ValueNumber As String) As String
+   Public Function GetValue(ByVal ValueName As String) As String
       Try
-         Return GetSetting(ApplicationVersion, "Options", ValueNumber, "")
+         Return GetSetting(ApplicationVersion, "Options", ValueName, "")
       Catch ex As Exception
          MsgBox("Get Value Error Caused by: " & ex.Message, MsgBoxStyle.Critical, ApplicationVersion)
          Return ""

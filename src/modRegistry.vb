@@ -51,8 +51,7 @@ Partial Module modRegistry
     Private _keyValue As String
 
     ''' <summary>
-    ''' Assign RegistryValue the value name before setting KeyValue, since the setter writes under
-    ''' that name.
+    ''' Assign RegistryValueName before setting KeyValue, since the setter writes under that name.
     ''' </summary>
     Public Property KeyValue() As String
         Get
@@ -60,22 +59,22 @@ Partial Module modRegistry
         End Get
         Set(ByVal value As String)
             _keyValue = value
-            SetValue(RegistryValue, value)
+            SetValue(RegistryValueName, value)
         End Set
     End Property
 
-    'Store the Value for each Key
-    Private _registryValue As String
+    'Store the value name for each Key
+    Private _registryValueName As String
 
     ''' <summary>
     ''' Holds the value name that KeyValue writes under until reassigned.
     ''' </summary>
-    Public Property RegistryValue() As String
+    Public Property RegistryValueName() As String
         Get
-            Return _registryValue
+            Return _registryValueName
         End Get
         Set(ByVal value As String)
-            _registryValue = value
+            _registryValueName = value
         End Set
     End Property
 
@@ -204,9 +203,9 @@ Partial Module modRegistry
         regSubKey.Close()
 
         ' Start looking for sub-sub keys
-        For Each oSubKey As String In allSettingsNames
+        For Each valueName As String In allSettingsNames
 
-            If oSubKey.IndexOf(Chr(92)) <> -1 Then
+            If valueName.IndexOf(Chr(92)) <> -1 Then
 
             End If
 

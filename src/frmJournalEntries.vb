@@ -194,7 +194,7 @@ Public Class frmJournalEntries
         Try
             Dim col As DataGridViewColumn
             For Each col In Me.DataGridView1.Columns
-                If CInt(IsEnabled) <> 0 Then
+                If IsEnabled <> 0 Then
                     Select Case col.Name
                         Case "_DateColumn"
                             col.DefaultCellStyle.BackColor = Color.White
@@ -307,12 +307,10 @@ Public Class frmJournalEntries
     End Sub
     Private Sub SetFilterCondenseBottom(Optional ByVal Condense As Boolean = False)
         Try
-            Dim moreFilter As String = ""
             If Condense Then
                 ' The condition is appended to whatever filter is already set. For example,
                 ' EntryNumber = 5 becomes EntryNumber = 5 and (Debit <> 0 OR Credit <> 0).
-                moreFilter = " and (Debit <> 0 OR Credit <> 0) "
-                BindingSourceEntries.Filter = BindingSourceEntries.Filter & moreFilter
+                BindingSourceEntries.Filter = BindingSourceEntries.Filter & " and (Debit <> 0 OR Credit <> 0) "
             Else
                 ' Turning condense off rebuilds the filter from JENumber and the account list
                 ' instead of trimming the appended text.

@@ -1,4 +1,3 @@
-Imports Microsoft.Reporting.WinForms
 Imports System.IO
 Partial Public Class frmMain
 
@@ -368,7 +367,6 @@ Partial Public Class frmMain
     End Sub
 
     Public Function SaveFile(Optional ByVal ForceDialog As Boolean = False) As Boolean
-        Dim frmProgress As New frmProcessing
         Try
             ' Nothing is saved unless CheckRegistration returns True.
             If CheckRegistration() = True Then

@@ -1,11 +1,3 @@
-Imports System.IO
-Imports System.Collections.ObjectModel
-Imports System.Data.OleDb
-Imports System.ComponentModel
-Imports System.Data.SqlClient
-Imports System.Data
-
-
 Partial Public Class frmMain
 
 
